@@ -31,25 +31,29 @@ Module md
         On Error Resume Next
         cn.Close()
     End Sub
-    Public Sub EXEC()
+    Public Sub EXEC(ParamArray p() As Object)
         cmd = New OleDb.OleDbCommand
         cmd.Connection = cn
         cmd.CommandText = sql
+        ' p holds the values of the positional ? in sql, in order.
+        For Each v In p : cmd.Parameters.AddWithValue("?", v) : Next
         cmd.ExecuteNonQuery()
     End Sub
-    Public Sub r()
+    Public Sub r(ParamArray p() As Object)
         cmd = New OleDb.OleDbCommand
         cmd.Connection = cn
         cmd.CommandText = sql
+        For Each v In p : cmd.Parameters.AddWithValue("?", v) : Next
         rs = cmd.ExecuteReader
     End Sub
     ''' <summary>
     ''' Returns the first column of the first row, or Nothing when the query gives no rows.
     ''' </summary>
-    Public Function ec()
+    Public Function ec(ParamArray p() As Object)
         cmd = New OleDb.OleDbCommand
         cmd.Connection = cn
         cmd.CommandText = sql
+        For Each v In p : cmd.Parameters.AddWithValue("?", v) : Next
         Return cmd.ExecuteScalar
     End Function
 

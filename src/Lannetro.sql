@@ -1,0 +1,48 @@
+-- The Lannetro database: its tables and first rows, run statement by statement through md at the first start
+create table grp(id INTEGER, grp TEXT, typ INTEGER, ord INTEGER);
+create table ledger(id INTEGER, ledger TEXT, grp INTEGER);
+create table trans(id INTEGER, ledger INTEGER, dt DATETIME, cr DOUBLE DEFAULT 0, dr DOUBLE DEFAULT 0, details TEXT, typ INTEGER, uid INTEGER, yy INTEGER);
+create table voucher(id INTEGER, transid INTEGER, typ INTEGER, bledger INTEGER, tledger INTEGER, amt DOUBLE);
+create table party(id INTEGER, party TEXT, addr TEXT, mobile TEXT, email TEXT, gsttin TEXT, panno TEXT, typ INTEGER, climit DOUBLE, ledger INTEGER);
+create table employee(id INTEGER, nme TEXT, adhar TEXT, adr TEXT, mobile TEXT, email TEXT, panno TEXT, salary DOUBLE, paymode INTEGER, ledger INTEGER, blood INTEGER, emergency TEXT);
+create table products(id INTEGER, product TEXT, gst DOUBLE, price DOUBLE, acost DOUBLE, typ INTEGER, hsn TEXT, unit TEXT, descr TEXT);
+create table sales(id INTEGER, party INTEGER, amt DOUBLE, trans INTEGER, dest TEXT, dt DATETIME, uid INTEGER, gst DOUBLE, igst YESNO DEFAULT FALSE);
+create table purchase(id INTEGER, dt DATETIME, amt DOUBLE, cgst DOUBLE, sgst DOUBLE, igst DOUBLE, trans INTEGER, party INTEGER, uid INTEGER, udt DATETIME);
+create table stock_trans(id INTEGER, prod INTEGER, outward DOUBLE, typ INTEGER, dt DATETIME, bno INTEGER, price DOUBLE, gst DOUBLE, cgst DOUBLE, sgst DOUBLE, ord INTEGER, igst DOUBLE DEFAULT 0);
+create table salary(id INTEGER, employee INTEGER, dt DATETIME, frm DATETIME, tto DATETIME, wdays DOUBLE, adays DOUBLE, diduction DOUBLE, salary DOUBLE, uid INTEGER, transid INTEGER);
+create table company(company TEXT, gsttin TEXT, addr TEXT, mobile TEXT, email TEXT, website TEXT, lhead TEXT, city TEXT, state INTEGER);
+create table users(id INTEGER, nme TEXT, pwd TEXT, role INTEGER, active INTEGER);
+create table dictionary(wrd TEXT, used INTEGER, typ INTEGER, prev TEXT, nxt TEXT);
+-- Group types as master_ledger names them: 0 Liability Balance Sheet, 1 Asset Balance Sheet, 2 Cr and 3 Dr Profit and Loss Account, 4 Cr and 5 Dr Trading Account
+insert into grp(id,grp,typ,ord) values(1,'Cash-in-Hand',1,1);
+insert into grp(id,grp,typ,ord) values(2,'Bank Accounts',1,2);
+insert into grp(id,grp,typ,ord) values(3,'Sundry Debtors',1,3);
+insert into grp(id,grp,typ,ord) values(4,'Sundry Creditors',0,4);
+insert into grp(id,grp,typ,ord) values(5,'Capital Account',0,5);
+insert into grp(id,grp,typ,ord) values(6,'Duties and Taxes',0,6);
+insert into grp(id,grp,typ,ord) values(7,'Current Liabilities',0,7);
+insert into grp(id,grp,typ,ord) values(8,'Fixed Assets',1,8);
+insert into grp(id,grp,typ,ord) values(9,'Current Assets',1,9);
+insert into grp(id,grp,typ,ord) values(10,'Indirect Incomes',2,10);
+insert into grp(id,grp,typ,ord) values(11,'Indirect Expenses',3,11);
+insert into grp(id,grp,typ,ord) values(12,'Sales Accounts',4,12);
+insert into grp(id,grp,typ,ord) values(13,'Direct Incomes',4,13);
+insert into grp(id,grp,typ,ord) values(14,'Purchase Accounts',5,14);
+insert into grp(id,grp,typ,ord) values(15,'Direct Expenses',5,15);
+-- The fixed ledgers that md and the bills post to (a_sale, a_purchase, a_cgst, a_sgst, a_igst, a_sl, a_oc)
+insert into ledger(id,ledger,grp) values(1,'Cash',1);
+insert into ledger(id,ledger,grp) values(2,'Sales',12);
+insert into ledger(id,ledger,grp) values(3,'Purchase',14);
+insert into ledger(id,ledger,grp) values(4,'CGST',6);
+insert into ledger(id,ledger,grp) values(5,'SGST',6);
+insert into ledger(id,ledger,grp) values(6,'IGST',6);
+insert into ledger(id,ledger,grp) values(7,'Salary',11);
+insert into ledger(id,ledger,grp) values(8,'Other Charges',11);
+insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(1,1,'2012-12-12',0,0,'By Opening Balance',0,0);
+insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(2,2,'2012-12-12',0,0,'By Opening Balance',0,0);
+insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(3,3,'2012-12-12',0,0,'By Opening Balance',0,0);
+insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(4,4,'2012-12-12',0,0,'By Opening Balance',0,0);
+insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(5,5,'2012-12-12',0,0,'By Opening Balance',0,0);
+insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(6,6,'2012-12-12',0,0,'By Opening Balance',0,0);
+insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(7,7,'2012-12-12',0,0,'By Opening Balance',0,0);
+insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(8,8,'2012-12-12',0,0,'By Opening Balance',0,0);
