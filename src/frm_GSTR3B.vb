@@ -33,7 +33,7 @@ Public Class frm_GSTR3B
             ' InStr gives a position, and any nonzero one counts as true; the match is
             ' case-sensitive.
             If InStr(f, ".pdf") Then
-                ListBox1.Items.Add(Replace(f, Application.UserAppDataPath + "\", ""))
+                ListBox1.Items.Add(Path.GetFileName(f))
             End If
 
         Next
@@ -41,6 +41,6 @@ Public Class frm_GSTR3B
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
-        System.Diagnostics.Process.Start(Application.UserAppDataPath + "\" + ListBox1.SelectedItem.ToString)
+        System.Diagnostics.Process.Start(Path.Combine(Application.UserAppDataPath, ListBox1.SelectedItem.ToString))
     End Sub
 End Class

@@ -24,7 +24,7 @@ Public Class frm_gstr1_export
         End While
         ' Grouping by the three rate columns gives one row per invoice per rate, with the taxable
         ' value summed as price times outward quantity.
-        sql = "SELECT Party.gsttin,Party.party,Sales.dt,Sales.id,sum(stock_trans.price*stock_trans.outward),stock_trans.sgst,stock_trans.cgst,stock_trans.igst,Sales.amt  FROM   ((sales Left JOIN Party ON Party.id=Sales.party) left join stock_trans on stock_trans.bno=sales.id) where year(sales.dt)=" & dt.Value.Year & " and month(sales.dt)=" & dt.Value.Month & " Group by  Party.gsttin,Party.party,Sales.dt,Sales.id,stock_trans.sgst,stock_trans.cgst,stock_trans.igst,sales.amt"
+        sql = "SELECT Party.gsttin,Party.party,Sales.dt,Sales.id,sum(stock_trans.price*stock_trans.outward),stock_trans.sgst,stock_trans.cgst,stock_trans.igst,Sales.amt  FROM   ((sales inner JOIN Party ON Party.id=Sales.party) left join stock_trans on stock_trans.bno=sales.id) where year(sales.dt)=" & dt.Value.Year & " and month(sales.dt)=" & dt.Value.Month & " Group by  Party.gsttin,Party.party,Sales.dt,Sales.id,stock_trans.sgst,stock_trans.cgst,stock_trans.igst,sales.amt"
         r()
         grd1.Rows.Clear()
         Dim za As String = ""

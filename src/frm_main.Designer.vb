@@ -35,6 +35,7 @@ Partial Class frm_main
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.TransactionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SqlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CashSalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OutwardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SQLToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditSalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -112,7 +113,7 @@ Partial Class frm_main
         '
         'TransactionToolStripMenuItem
         '
-        Me.TransactionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SqlToolStripMenuItem, Me.OutwardToolStripMenuItem, Me.SQLToolStripMenuItem1, Me.EditSalesToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.TransactionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SqlToolStripMenuItem, Me.CashSalesToolStripMenuItem, Me.OutwardToolStripMenuItem, Me.SQLToolStripMenuItem1, Me.EditSalesToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.TransactionToolStripMenuItem.Name = "TransactionToolStripMenuItem"
         Me.TransactionToolStripMenuItem.Size = New System.Drawing.Size(92, 20)
         Me.TransactionToolStripMenuItem.Text = "&Transaction"
@@ -123,6 +124,12 @@ Partial Class frm_main
         Me.SqlToolStripMenuItem.Name = "SqlToolStripMenuItem"
         Me.SqlToolStripMenuItem.Size = New System.Drawing.Size(224, 22)
         Me.SqlToolStripMenuItem.Text = "&Sales"
+        '
+        'CashSalesToolStripMenuItem
+        '
+        Me.CashSalesToolStripMenuItem.Name = "CashSalesToolStripMenuItem"
+        Me.CashSalesToolStripMenuItem.Size = New System.Drawing.Size(224, 22)
+        Me.CashSalesToolStripMenuItem.Text = "&Cash Sales"
         '
         'OutwardToolStripMenuItem
         '
@@ -573,6 +580,7 @@ Partial Class frm_main
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents TransactionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SqlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CashSalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OutwardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SQLToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditSalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

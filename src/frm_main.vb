@@ -74,6 +74,13 @@ Public Class frm_main
         sp.Visible = False
     End Sub
 
+    Private Sub CashSalesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CashSalesToolStripMenuItem.Click
+        trans_Sales_Cash.MdiParent = Me
+        trans_Sales_Cash.Show()
+        trans_Sales_Cash.BringToFront()
+        sp.Visible = False
+    End Sub
+
     Private Sub OutwardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OutwardToolStripMenuItem.Click
         trans_purchase.MdiParent = Me
         trans_purchase.Show()

@@ -288,7 +288,7 @@ nxt:
         ' apart.
         b = Val(ec() & "DSG") + 1
         For i = 0 To grd.Rows.Count - 1
-            sql = "Insert into stock_trans(id,prod,outward,typ,dt,bno,price,gst,cgst,sgst,ord) values(" & b & "," & Val(grd.Rows(i).Cells("gid").Value) & "," _
+            sql = "Insert into stock_trans(id,prod,outward,typ,dt,bno,price,gst,cgst,sgst,ord) values(" & b & "," & Val(Replace(grd.Rows(i).Cells("gid").Value, "P", "")) & "," _
                 & Val(grd.Rows(i).Cells("gqty").Value) & ",2,'" & Format(Now, "yyyy-MM-dd HH:mm:ss") & "'," & a & "," & Val(grd.Rows(i).Cells("gprice").Value) & "," _
                 & Val(grd.Rows(i).Cells("ggst").Value) & "," & Math.Round(Val(grd.Rows(i).Cells("ggst").Value) / 2, 2) & "," & Math.Round(Val(grd.Rows(i).Cells("ggst").Value) / 2, 2) & "," & i & ")"
             exec()

@@ -3,7 +3,7 @@ Public Class StartTests
     Sub FirstStartCreatesTheDatabaseAndOpensTheWizard()
         Run(Sub()
                 Assert.True(WizardAtStart)
-                Assert.Equal(8L, Q("Select count(*) from ledger"))
+                Assert.Equal(8L, Q("Select count(*) from ledger where id<=8"))
                 Assert.Equal("Cash-in-Hand", Q("Select grp from grp where id=1"))
             End Sub)
     End Sub

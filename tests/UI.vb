@@ -12,6 +12,8 @@ Friend Module UI
     Public ReadOnly Said As New List(Of String)
     Public ReadOnly Answers As New Queue(Of DialogResult)
     Public WizardAtStart As Boolean
+    ' The path a file dialog is answered with; Nothing cancels it.
+    Public FileAnswer As String
     Private host As Form
 
     Friend ReadOnly Property Forms As Lannetro.My.MyProject.MyForms
@@ -37,7 +39,8 @@ Friend Module UI
     Public Function Click(b As Button, ParamArray answer() As DialogResult) As List(Of String)
         Said.Clear()
         For Each d In answer : Answers.Enqueue(d) : Next
-        b.PerformClick()
+        ' As a click: PerformClick does nothing on a button of a tab not shown.
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
         Return New List(Of String)(Said)
     End Function
 
@@ -65,6 +68,12 @@ Friend Module UI
             If f.GetType.Name = "MessageBoxForm" AndAlso f.Visible Then
                 Said.Add(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue, DialogResult.Yes)
+                Exit For
+            ElseIf f.GetType.Name = "DialogForm" AndAlso f.Visible Then
+                Dim d = f.GetType.GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                Dim fd = GetType(FileDialog)
+                fd.GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(d).Text = FileAnswer
+                fd.GetMethod(If(FileAnswer Is Nothing, "OnClickCancelButton", "OnClickOpenSaveButton"), BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, {Nothing, EventArgs.Empty})
                 Exit For
             End If
         Next
@@ -94,6 +103,18 @@ Friend Module UI
         Forms.frm_login.pass.Text = pwd
         Return Click(Forms.frm_login.Button1)
     End Function
+
+    ' Double-clicks a grid cell, as the user does to edit a row.
+    Public Sub DoubleClick(g As DataGridView, row As Integer, col As Integer)
+        g.CurrentCell = g.Rows(row).Cells(col)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
+    End Sub
+
+    ' Opens a screen from its menu item, as the user does.
+    Public Sub Menu(item As ToolStripMenuItem)
+        Said.Clear()
+        item.PerformClick()
+    End Sub
 
     ' The first column of the first row of a query, through md.
     Public Function Q(s As String, ParamArray p() As Object) As Object
