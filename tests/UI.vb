@@ -110,6 +110,56 @@ Friend Module UI
         GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
+    ' A key released in a box, as typed by the user.
+    Public Sub Key(c As Control, k As Keys)
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ' A party with its ledger under Sundry Debtors, as the party master saves one. Returns the
+    ' "id - name" that the bills list.
+    Public Function NewParty(name As String, gstin As String) As String
+        Dim l = Val(Q("Select max(id) from ledger") & "") + 1
+        sql = "Insert into ledger(id,ledger,grp) values(?,?,3)"
+        EXEC(l, name)
+        Dim t = Val(Q("Select max(id) from trans") & "") + 1
+        sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(?,?,'2012-12-12',0,0,'By Opening Balance',0,1)"
+        EXEC(t, l)
+        Dim p = Val(Q("Select max(id) from party") & "") + 1
+        sql = "Insert into party(id,party,addr,mobile,email,gsttin,panno,typ,climit,ledger) values(?,?,'-','-','-',?,'-',0,0,?)"
+        EXEC(p, name, gstin, l)
+        Return p & " - " & name
+    End Function
+
+    ' A product as the product master saves one; returns the "P<id> - name" that the bills list.
+    Public Function NewProduct(name As String, price As Double, gst As Double) As String
+        Dim p = Val(Q("Select max(id) from products") & "") + 1
+        sql = "Insert into products(id,product,gst,price,acost,typ,hsn,unit,descr) values(?,?,?,?,?,1,'1001','Nos','-')"
+        EXEC(p, name, gst, price, price / 2)
+        Return "P" & p & " - " & name
+    End Function
+
+    ' A bill entered on the Sales screen (or Cash Sales with cash); returns its bill number.
+    Public Function Sell(party As String, lines As (product As String, qty As Double)(), Optional igst As Boolean = False, Optional cash As Boolean = False) As Long
+        Menu(If(cash, Forms.frm_main.CashSalesToolStripMenuItem, Forms.frm_main.SqlToolStripMenuItem))
+        Dim f As Form = If(cash, CType(Forms.trans_Sales_Cash, Form), Forms.trans_sales)
+        Dim c = Function(n As String) f.Controls.Find(n, True)(0)
+        c("party").Text = party
+        CType(c("igst"), CheckBox).Checked = igst
+        For Each line In lines
+            c("product").Text = line.product
+            Key(c("product"), Keys.Enter)
+            c("qty").Text = line.qty
+            Click(c("Button1"))
+        Next
+        Click(c("Button4"))
+        Return Q("Select max(id) from sales")
+    End Function
+
+    ' What a report screen's viewer shows.
+    Public Function Viewer(f As Form) As String
+        Return f.Controls.Find("crv", True)(0).Text
+    End Function
+
     ' Opens a screen from its menu item, as the user does.
     Public Sub Menu(item As ToolStripMenuItem)
         Said.Clear()
