@@ -42,7 +42,7 @@ Public Class MasterTests
                 f.cr.SelectedIndex = 1
                 Assert.Empty(Click(f.Button2))
                 Dim l = Q("Select ledger from party where party='Kumar Stores'")
-                Assert.Equal("Kumar Stores", Q("Select ledger from ledger where id=? and grp=3", l))
+                Assert.Equal("Kumar Stores", Q("Select ledger from ledger where id=? and grp=5", l))
                 Assert.Equal(1200.0, Q("Select dr from trans where typ=0 and ledger=?", l))
                 Forms.master_party.srch.Text = "kumar"
                 Assert.Equal("Kumar Stores", Forms.master_party.grd.CurrentRow.Cells("party").Value)
@@ -84,7 +84,7 @@ Public Class MasterTests
                 f.grp.SelectedIndex = f.grp.Items.IndexOf("Current Liabilities")
                 Assert.Empty(Click(f.Save))
                 Dim l = Q("Select ledger from employee where nme='Anil' and salary=15000")
-                Assert.Equal("Anil", Q("Select ledger from ledger where id=? and grp=7", l))
+                Assert.Equal("Anil", Q("Select ledger from ledger where id=? and grp=9", l))
                 Assert.Equal(1L, Q("Select count(*) from trans where typ=0 and ledger=?", l))
                 Forms.master_employee.Close()
             End Sub)

@@ -119,7 +119,7 @@ Friend Module UI
     ' "id - name" that the bills list.
     Public Function NewParty(name As String, gstin As String) As String
         Dim l = Val(Q("Select max(id) from ledger") & "") + 1
-        sql = "Insert into ledger(id,ledger,grp) values(?,?,3)"
+        sql = "Insert into ledger(id,ledger,grp) values(?,?,5)"
         EXEC(l, name)
         Dim t = Val(Q("Select max(id) from trans") & "") + 1
         sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(?,?,'2012-12-12',0,0,'By Opening Balance',0,1)"
@@ -153,6 +153,19 @@ Friend Module UI
         Next
         Click(c("Button4"))
         Return Q("Select max(id) from sales")
+    End Function
+
+    ' A voucher entered on the screen that item opens; returns the trans id of its postings.
+    Public Function Voucher(item As ToolStripMenuItem, f As Form, day As Date, by As String, too As String, amt As Double, details As String) As Object
+        Menu(item)
+        Dim c = Function(n As String) f.Controls.Find(n, True)(0)
+        CType(c("dt"), DateTimePicker).Value = day
+        c("amt").Text = amt
+        c("bledger").Text = by
+        c("tledger").Text = too
+        c("details").Text = details
+        Click(c("save"))
+        Return Q("Select transid from voucher where id=(Select max(id) from voucher)")
     End Function
 
     ' What a report screen's viewer shows.
