@@ -41,6 +41,9 @@ Public Class frm_GSTR3B
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
-        System.Diagnostics.Process.Start(Path.Combine(Application.UserAppDataPath, ListBox1.SelectedItem.ToString))
+        Dim f As String = Path.Combine(Application.UserAppDataPath, ListBox1.SelectedItem.ToString)
+        ' Mono's shell execute does not hand a document to the desktop's opener, so on Linux
+        ' xdg-open is started with the file's path.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", Chr(34) & f & Chr(34)) Else System.Diagnostics.Process.Start(f)
     End Sub
 End Class
