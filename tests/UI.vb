@@ -89,12 +89,20 @@ Friend Module UI
         Next
         Forms.frm_login.Show()
         WizardAtStart = Forms.frm_template.Visible And Not Forms.frm_login.Visible
-        Forms.frm_template.Hide()
+        LetGo()
         sql = "Insert into company(company,gsttin,addr,mobile,email,website,city,state) values('Test Traders','32AAAAA0000A1Z5','Main Road','9999999999','a@b.c','-','Kochi',17)"
         EXEC()
         sql = "Insert into users(id,nme,pwd,role,active) values(1,'admin','admin123',1,1)"
         EXEC()
         Login("admin", "admin123")
+    End Sub
+
+    ' Lets the setup wizard go without its Closed handler, which ends the program.
+    Public Sub LetGo()
+        Dim f = Forms.frm_template
+        Dim h = [Delegate].CreateDelegate(GetType(EventHandler), f, f.GetType.GetMethod("frm_template_Closed", BindingFlags.NonPublic Or BindingFlags.Instance))
+        f.GetType.GetEvent("Closed").RemoveEventHandler(f, h)
+        Forms.frm_template = Nothing
     End Sub
 
     Public Function Login(name As String, pwd As String) As List(Of String)
