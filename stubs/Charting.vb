@@ -1,7 +1,6 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting, whose Chart throws
 ' NotImplementedException under Mono. It draws plainly: the title, and one bar per point scaled to
 ' the largest value, with its X text under it.
-Imports System.ComponentModel
 
 Namespace System.Windows.Forms.DataVisualization.Charting
     Public Enum GradientStyle

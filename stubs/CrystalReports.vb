@@ -1,7 +1,6 @@
 ' Stand-in for the Crystal Reports runtime and viewer (CrystalDecisions.*), a renderer this machine
 ' cannot have; the .rpt layouts are not in the repository either. A report keeps what the screen
 ' hands to it, and the viewer shows that as plain read-only text.
-Imports System.ComponentModel
 
 Namespace CrystalDecisions.CrystalReports.Engine
     Public Class ReportDocument

@@ -1,10 +1,6 @@
 ' Stand-in for the Jet OLE DB provider (System.Data.OleDb), which Mono does not implement. It runs
 ' the program's Jet SQL on a SQLite file through Mono.Data.Sqlite, turning what SQLite reads
 ' otherwise: #date# literals, "Delete * from", and the Jet functions Format, Year and Month.
-Imports System.Data.Common
-Imports System.Globalization
-Imports System.Text.RegularExpressions
-Imports Mono.Data.Sqlite
 
 Namespace OleDb
     Public Class OleDbConnection

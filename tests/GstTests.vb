@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Newtonsoft.Json.Linq
-
 Public Class GstTests
     <Fact>
     Sub Gstr1ExportWritesTheMonthsPartySalesAsJson()

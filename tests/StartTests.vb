@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-
 Public Class StartTests
     <Fact>
     Sub FirstStartCreatesTheDatabaseAndOpensTheWizard()
@@ -75,7 +72,7 @@ Public Class StartTests
         Run(Sub()
                 Dim m = Forms.frm_main
                 m.a = 12
-                GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.Timer1, {EventArgs.Empty})
+                GetType(System.Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m.Timer1, {EventArgs.Empty})
                 Assert.False(m.Visible)
                 Assert.True(Forms.frm_login.Visible)
                 Login("admin", "admin123")
