@@ -66,12 +66,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class ConnectionInfo
-        Public Database As String = "", User As String = ""
+        Public Database As String = ""
         Public Sub SetConnection(server As String, database As String, integratedSecurity As Boolean)
             Me.Database = database
         End Sub
+        ' No database is opened without the layouts, so the logon is not kept.
         Public Sub SetLogon(user As String, password As String)
-            Me.User = user
         End Sub
     End Class
 
