@@ -239,7 +239,6 @@ Public Class acc_journal
         If grd.CurrentRow Is Nothing Then Exit Sub
         If Val(grd.Rows(grd.CurrentRow.Index).Cells("id").Value) = 0 Then Exit Sub
         id.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("id").Value)
-        dt.Value = (grd.Rows(grd.CurrentRow.Index).Cells("dt").Value)
         amt.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("amt").Value)
         ' Rebuilt in the "id - name" form so that save reads the ledger id with Val.
         bledger.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("blid").Value) & " - " & grd.Rows(grd.CurrentRow.Index).Cells("bled").Value
@@ -250,6 +249,7 @@ Public Class acc_journal
         blst.Visible = False
         ' Kept for save, which uses it to replace this voucher's postings.
         transid = Val(grd.Rows(grd.CurrentRow.Index).Cells("transid").Value)
+        dt.Value = (grd.Rows(grd.CurrentRow.Index).Cells("dt").Value)
 
     End Sub
 

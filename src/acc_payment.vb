@@ -277,7 +277,6 @@ Public Class acc_payment
         End If
 
         id.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("id").Value)
-        dt.Value = CDate(grd.Rows(grd.CurrentRow.Index).Cells("dt").Value)
         amt.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("amt").Value)
 
         ' The "id - name" form is rebuilt so save_Click can read the ledger id with Val.
@@ -288,6 +287,7 @@ Public Class acc_payment
         tlst.Visible = False
         blst.Visible = False
         transid = Val(grd.Rows(grd.CurrentRow.Index).Cells("transid").Value)
+        dt.Value = CDate(grd.Rows(grd.CurrentRow.Index).Cells("dt").Value)
 
 
     End Sub

@@ -204,7 +204,6 @@ Public Class acc_receipt
     Private Sub grd_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles grd.CellDoubleClick
         If Val(grd.Rows(grd.CurrentRow.Index).Cells("id").Value) = 0 Then Exit Sub
         id.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("id").Value)
-        dt.Value = CDate(grd.Rows(grd.CurrentRow.Index).Cells("dt").Value)
         amt.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("amt").Value)
         bledger.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("blid").Value) & " - " & grd.Rows(grd.CurrentRow.Index).Cells("bled").Value
         tledger.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("tlid").Value) & " - " & grd.Rows(grd.CurrentRow.Index).Cells("ledger").Value
@@ -214,6 +213,7 @@ Public Class acc_receipt
         ' The edit path in save_Click updates and deletes by transid, so it must come from the row
         ' being edited.
         transid = Val(grd.Rows(grd.CurrentRow.Index).Cells("transid").Value)
+        dt.Value = CDate(grd.Rows(grd.CurrentRow.Index).Cells("dt").Value)
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs)

@@ -22,21 +22,28 @@ Public Class VoucherTests
     End Sub
 
     <Fact>
-    Sub JournalAddedThenEditedByDoubleClick()
+    Sub SecondVoucherOfADayEditedByDoubleClick()
         Run(Sub()
                 Dim day = New Date(2018, 3, 5)
-                Dim tr = Voucher(Forms.frm_main.JournalVoucherToolStripMenuItem, Forms.acc_journal, day, "2 - Sales", "8 - Other Charges", 90, "Wrong posting moved")
-                Dim f = Forms.acc_journal
-                f.dt.Value = day
-                DoubleClick(f.grd, 0, 0)
-                Assert.Equal("90", f.amt.Text)
-                f.amt.Text = "120"
-                Click(f.save)
-                Assert.Equal(120.0, Q("Select amt from voucher where transid=?", tr))
-                Assert.Equal(120.0, Q("Select cr from trans where id=? and ledger=2", tr))
-                Assert.Equal(120.0, Q("Select dr from trans where id=? and ledger=8", tr))
-                Assert.Equal(2L, Q("Select count(*) from trans where id=?", tr))
-                f.Close()
+                For Each s In {(Forms.frm_main.RecieptsToolStripMenuItem, CType(Forms.acc_receipt, Form)), (Forms.frm_main.PaymentsToolStripMenuItem, Forms.acc_payment), (Forms.frm_main.JournalVoucherToolStripMenuItem, Forms.acc_journal)}
+                    Dim f = s.Item2
+                    Dim c = Function(n As String) f.Controls.Find(n, True)(0)
+                    Dim first = Voucher(s.Item1, f, day, "2 - Sales", "8 - Other Charges", 90, "First of the day")
+                    Dim tr = Voucher(s.Item1, f, day, "2 - Sales", "8 - Other Charges", 70, "Wrong posting moved")
+                    ' Picked as the user picks a day: the picker keeps the time of day.
+                    CType(c("dt"), DateTimePicker).Value = day.AddHours(10)
+                    DoubleClick(c("grd"), 1, 0)
+                    Assert.Equal("70", c("amt").Text)
+                    c("amt").Text = "120"
+                    Click(c("save"))
+                    Assert.Equal(120.0, Q("Select amt from voucher where transid=?", tr))
+                    Assert.Equal(120.0, Q("Select cr from trans where id=? and ledger=2", tr))
+                    Assert.Equal(120.0, Q("Select dr from trans where id=? and ledger=8", tr))
+                    Assert.Equal(2L, Q("Select count(*) from trans where id=?", tr))
+                    Assert.Equal(90.0, Q("Select cr from trans where id=? and ledger=2", first))
+                    Assert.Equal(2L, Q("Select count(*) from trans where id=?", first))
+                    f.Close()
+                Next
             End Sub)
     End Sub
 
