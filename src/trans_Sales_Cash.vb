@@ -79,7 +79,7 @@ Public Class trans_Sales_Cash
     End Sub
     Private Sub gtdata()
         price.Text = ""
-        If Val(party.Text) = 0 Then
+        If party.Text = "" Then
             product.Text = ""
             MsgBox("Select the Party!")
             party.Focus()
@@ -163,7 +163,7 @@ nxt:
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim a As Integer
-        If Val(party.Text) = 0 Then
+        If party.Text = "" Then
             MsgBox("Select the Party!")
             party.Focus()
             Exit Sub

@@ -79,7 +79,7 @@ Public Class trans_sales
         End If
 
         For o As Integer = 0 To srch.Count - 1
-            If Val(srch(o)) = Val(product.Text) Then
+            If srch(o) = product.Text Then
                 unit.Text = unt(o)
                 Exit For
             End If

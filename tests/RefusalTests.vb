@@ -20,6 +20,7 @@ Public Class RefusalTests
                 Assert.Equal({"Enter the Amount!"}, Empty(m.PaymentsToolStripMenuItem, Forms.acc_payment, "save"))
                 Assert.Equal({"Enter the Amount!"}, Empty(m.JournalVoucherToolStripMenuItem, Forms.acc_journal, "save"))
                 Assert.Equal({"Select the Products!"}, Empty(m.CashSalesToolStripMenuItem, Forms.trans_Sales_Cash, "Button4"))
+                Assert.Equal({"Select the Party!"}, Empty(m.CashSalesToolStripMenuItem, Forms.trans_Sales_Cash, "Button1"))
                 Assert.Equal({"Enter the Bill Number!"}, Empty(m.EWayBillToolStripMenuItem, Forms.rpt_ewaybill, "Button1"))
                 Assert.Equal({"Select Sales or Purchase!"}, Empty(m.EditSalesToolStripMenuItem, Forms.edt_sales, "Button1"))
                 FileAnswer = Nothing

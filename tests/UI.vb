@@ -144,7 +144,8 @@ Friend Module UI
     End Function
 
     ' A bill entered on the Sales screen (or Cash Sales with cash); returns its bill number.
-    Public Function Sell(party As String, lines As (product As String, qty As Double)(), Optional igst As Boolean = False, Optional cash As Boolean = False) As Long
+    ' before runs when the lines are in, before the save.
+    Public Function Sell(party As String, lines As (product As String, qty As Double)(), Optional igst As Boolean = False, Optional cash As Boolean = False, Optional before As Action = Nothing) As Long
         Menu(If(cash, Forms.frm_main.CashSalesToolStripMenuItem, Forms.frm_main.SqlToolStripMenuItem))
         Dim f As Form = If(cash, CType(Forms.trans_Sales_Cash, Form), Forms.trans_sales)
         Dim c = Function(n As String) f.Controls.Find(n, True)(0)
@@ -156,6 +157,7 @@ Friend Module UI
             c("qty").Text = line.qty
             Click(c("Button1"))
         Next
+        before?.Invoke()
         Click(c("Button4"))
         Return Q("Select max(id) from sales")
     End Function
