@@ -4,6 +4,7 @@ Public Class frm_GSTR2_Export
         ' marks.
         sql = "Select party.gsttin, purchase.dt,purchase.amt,purchase.cgst,purchase.sgst,purchase.igst from purchase left join party on purchase.party=party.id where purchase.dt<=#" + Format(tdt.Value, "dd-MMM-yyyy") + "# and dt>=#" + Format(fdt.Value, "dd-MMM-yyyy") + "#"
         r()
+        grd.Rows.Clear()
 
         Dim ar As Integer
         While rs.Read

@@ -39,7 +39,7 @@ Public Class frm_gstr1_export
         While rs.Read
             Dim c As Integer = grd1.Rows.Add
             ' The header and the opening of the b2b array are written once, on the first row.
-            If c = 0 Then writer.WriteLine("{" & Chr(34) & "gstin" & Chr(34) & ":" & Chr(34) & ccgstin & Chr(34) & "," & Chr(34) & "fp" & Chr(34) & ":" & Chr(34) & dt.Value.Month & dt.Value.Year & Chr(34) & "," & Chr(34) & "version" & Chr(34) & ":" & Chr(34) & "GST2.3.0" & Chr(34) & "," & Chr(34) & "hash" & Chr(34) & ":" & Chr(34) & "hash" & Chr(34) & "," & Chr(34) & "b2b" & Chr(34) & ":" & "[")
+            If c = 0 Then writer.WriteLine("{" & Chr(34) & "gstin" & Chr(34) & ":" & Chr(34) & ccgstin & Chr(34) & "," & Chr(34) & "fp" & Chr(34) & ":" & Chr(34) & Format(dt.Value, "MMyyyy") & Chr(34) & "," & Chr(34) & "version" & Chr(34) & ":" & Chr(34) & "GST2.3.0" & Chr(34) & "," & Chr(34) & "hash" & Chr(34) & ":" & Chr(34) & "hash" & Chr(34) & "," & Chr(34) & "b2b" & Chr(34) & ":" & "[")
             ' A new ctin block opens whenever the GSTIN differs from the previous row, so each
             ' party's rows must come together.
             If za <> rs(0) Then

@@ -141,7 +141,7 @@ Public Class frm_gstr2a
             .sgst.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("sgst").Value & "DGS")
             .igst.Text = Val(grd.Rows(grd.CurrentRow.Index).Cells("igst").Value & "DGS")
             On Error Resume Next
-            .dt.Value = grd.Rows(grd.CurrentRow.Index).Cells("dt").Value
+            .dt.Value = Date.ParseExact(grd.Rows(grd.CurrentRow.Index).Cells("dt").Value, "dd-MM-yyyy", Globalization.CultureInfo.InvariantCulture)
         End With
     End Sub
 

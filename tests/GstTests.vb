@@ -10,13 +10,17 @@ Public Class GstTests
                 Forms.trans_sales.Close()
                 Sell("1 - Walk-in", {(NewProduct("Tape", 20, 18), 1.0)}, cash:=True)
                 Forms.trans_Sales_Cash.Close()
+                ' The three bills moved to a month below 10.
+                sql = "Update sales set dt='2025-09-15 10:00:00' where id>=?"
+                EXEC(b)
                 Menu(Forms.frm_main.ExportToolStripMenuItem1)
                 Dim f = Forms.frm_gstr1_export
                 Assert.Equal({"Select the Month and process to generate the Jason file!"}, Click(f.Button2))
+                f.dt.Value = New Date(2025, 9, 1)
                 Click(f.Button1)
                 Dim j = JObject.Parse(File.ReadAllText(Application.LocalUserAppDataPath & "/jason.json"))
                 Assert.Equal(ccgstin, j("gstin").ToString)
-                Assert.Equal(Now.Month & "" & Now.Year, j("fp").ToString)
+                Assert.Equal("092025", j("fp").ToString)
                 Dim b2b = j("b2b").Cast(Of JToken)
                 Dim inv = b2b.First(Function(x) x("ctin").ToString = "32JSONP1234J1Z5")("inv")(0)
                 Assert.Equal(b.ToString, inv("inum").ToString)
@@ -54,7 +58,7 @@ Public Class GstTests
                 Dim js = Path.GetTempPath & "gstr2a-test.json"
                 File.WriteAllText(js, "{""gstin"":""32AAAAA0000A1Z5"",""fp"":""112026"",""b2b"":[{""ctin"":""32GSTSU1234G1Z5"",""inv"":[" &
                     "{""inum"":""A1"",""idt"":""20-11-2026"",""val"":1180,""pos"":""32"",""rchrg"":""N"",""inv_typ"":""R"",""itms"":[{""num"":1801,""itm_det"":{""txval"":1000,""rt"":18,""camt"":90,""samt"":90,""iamt"":0,""csamt"":0}}]}," &
-                    "{""inum"":""A2"",""idt"":""22-11-2026"",""val"":590,""pos"":""32"",""rchrg"":""N"",""inv_typ"":""R"",""itms"":[{""num"":1801,""itm_det"":{""txval"":500,""rt"":18,""camt"":45,""samt"":45,""iamt"":0,""csamt"":0}}]}]}]}")
+                    "{""inum"":""A2"",""idt"":""03-11-2026"",""val"":590,""pos"":""32"",""rchrg"":""N"",""inv_typ"":""R"",""itms"":[{""num"":1801,""itm_det"":{""txval"":500,""rt"":18,""camt"":45,""samt"":45,""iamt"":0,""csamt"":0}}]}]}]}")
                 Menu(Forms.frm_main.ImportVarifyToolStripMenuItem)
                 Dim f = Forms.frm_gstr2a
                 FileAnswer = js
@@ -65,6 +69,8 @@ Public Class GstTests
                 Assert.Equal(p, Forms.trans_purchase.party.Text)
                 Assert.Equal("500", Forms.trans_purchase.tamt.Text)
                 Assert.Equal("45", Forms.trans_purchase.cgst.Text)
+                ' The file's dates are dd-MM-yyyy.
+                Assert.Equal(New Date(2026, 11, 3), Forms.trans_purchase.dt.Value.Date)
                 Forms.trans_purchase.Close()
                 f.Close()
             End Sub)
@@ -85,6 +91,10 @@ Public Class GstTests
                 Dim f = Forms.frm_GSTR2_Export
                 f.fdt.Value = New Date(2019, 5, 1)
                 f.tdt.Value = New Date(2019, 5, 31)
+                Click(f.Button1)
+                ' A second Process shows the second range only, once.
+                f.fdt.Value = New Date(2019, 5, 10)
+                f.tdt.Value = New Date(2019, 6, 30)
                 Click(f.Button1)
                 Dim row = f.grd.Rows.Cast(Of DataGridViewRow).Single(Function(x) x.Cells("gstin").Value = "32RANGE1234R1Z5")
                 Assert.Equal("10-05-2019", row.Cells("dt").Value)
