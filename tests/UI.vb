@@ -57,6 +57,12 @@ Friend Module UI
         t.IsBackground = True
         t.Start()
         ready.WaitOne()
+        ' The forms' thread ends before the test domain unloads; aborted while painting, it
+        ' crashed Mono's test host in libgdiplus.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                             host.BeginInvoke(Sub() Application.ExitThread())
+                                                             t.Join(5000)
+                                                         End Sub
         Run(AddressOf FirstStart)
     End Sub
 
