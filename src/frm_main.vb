@@ -209,12 +209,12 @@ Public Class frm_main
         Next
         ' Takes rows from the first day of the current month onward, one chart point per day. The
         ' X value is the date formatted as short-date text.
-        sql = "select Format([dt],'short date'),Sum(amt) from sales where dt>=#" & Format(Now, "01-MMM-yyyy") & "# group by Format([dt],'short date') order by Format([dt],'short date')"
+        sql = "select Format([dt],'short date'),Sum(amt) from sales where dt>=#" & Format(Now, "01-MMM-yyyy") & "# group by Format([dt],'short date') order by Min([dt])"
         r()
         While rs.Read
             Chart1.Series("Sales").Points.AddXY(rs(0), rs(1))
         End While
-        sql = "select Format([dt],'short date'),Sum(amt) from purchase where dt>=#" & Format(Now, "01-MMM-yyyy") & "# group by Format([dt],'short date') order by Format([dt],'short date')"
+        sql = "select Format([dt],'short date'),Sum(amt) from purchase where dt>=#" & Format(Now, "01-MMM-yyyy") & "# group by Format([dt],'short date') order by Min([dt])"
         r()
         While rs.Read
             Chart2.Series("Purchase").Points.AddXY(rs(0), rs(1))
@@ -311,13 +311,13 @@ Public Class frm_main
             ' The points are cleared before refilling, so repeated calls do not add each day
             ' twice.
             Chart1.Series("Sales").Points.Clear()
-            sql = "select Format([dt],'short date'),Sum(amt) from sales where dt>=#" & Format(Now, "01-MMM-yyyy") & "# group by Format([dt],'short date') order by Format([dt],'short date')"
+            sql = "select Format([dt],'short date'),Sum(amt) from sales where dt>=#" & Format(Now, "01-MMM-yyyy") & "# group by Format([dt],'short date') order by Min([dt])"
             r()
             While rs.Read
                 Chart1.Series("Sales").Points.AddXY(rs(0), rs(1))
             End While
             Chart2.Series("Purchase").Points.Clear()
-            sql = "select Format([dt],'short date'),Sum(amt) from purchase where dt>=#" & Format(Now, "01-MMM-yyyy") & "# group by Format([dt],'short date') order by Format([dt],'short date')"
+            sql = "select Format([dt],'short date'),Sum(amt) from purchase where dt>=#" & Format(Now, "01-MMM-yyyy") & "# group by Format([dt],'short date') order by Min([dt])"
             r()
             While rs.Read
                 Chart2.Series("Purchase").Points.AddXY(rs(0), rs(1))
@@ -333,6 +333,10 @@ Public Class frm_main
         Dim l As Label
         Dim i As Integer
         Dim p, q As Integer
+        ' Alerts of an earlier call are hidden first, so only the current ones show.
+        For i = 1 To 10
+            Controls.Find("lbl" & i, True).FirstOrDefault.Visible = False
+        Next
         i = 0
         sql = "Select count(*) from ledger"
         ' Appending letters makes Val safe on any result: "12DGS" gives 12, and an empty result
@@ -555,9 +559,10 @@ Public Class frm_main
             l = Controls.Find("lbl" & i, True).FirstOrDefault
             l.MaximumSize = New Size(sp.Panel2.Width - 20, 0)
             ' Wrapped heights no longer match once the width changes, so every label is collapsed
-            ' again.
+            ' again, and adj stacks them anew.
             l.Height = 17
         Next
+        adj(0)
     End Sub
 
     Private Sub GSTR2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GSTR2ToolStripMenuItem.Click

@@ -212,6 +212,8 @@ Module md
                 requeststrem.Close()
             End Using
         Catch ex As Exception
+            ' The caller learns of a failed upload.
+            Throw
         End Try
 
     End Sub
@@ -271,7 +273,7 @@ Module md
         sql = "Select gsttin from company"
 
         Dim fp As Integer
-        Dim wk As JObject
+        Dim wk As JObject = JObject.Parse(File.ReadAllText(js))
 
         fp = wk.SelectToken("fp").ToString
 

@@ -105,6 +105,15 @@ Public Class StartTests
                 Assert.Equal(Q("Select sum(amt) from sales where dt>=?", Today), s(s.Count - 1).YValue)
                 Assert.Equal(Q("Select sum(amt) from purchase where dt>=?", Today), m.Chart2.Series("Purchase").Points.Last.YValue)
                 Assert.Equal(Format(Today, "short date"), s(s.Count - 1).XValue)
+                ' An alert goes when its cause does, as a screen closes.
+                Dim backups = Function() Enumerable.Range(1, 10).Select(Function(i) m.Controls.Find("lbl" & i, True)(0)).Count(Function(l) l.Visible AndAlso l.Text.StartsWith("Data Backup"))
+                File.WriteAllText(Application.LocalUserAppDataPath & "/backup.ttf", Format(Today.AddDays(-30), "dd-MMM-yyyy"))
+                For Each shown In {True, False}
+                    m.chk(4) = shown
+                    Menu(m.OutwardToolStripMenuItem)
+                    Forms.trans_purchase.Close()
+                    Assert.Equal(If(shown, 1, 0), backups())
+                Next
             End Sub)
     End Sub
 
@@ -159,6 +168,8 @@ Public Class StartTests
                 role = 2
                 Menu(Forms.frm_main.RestoreDataBaseToolStripMenuItem)
                 Assert.Equal({"You dont have privillages!"}, Said)
+                ' A failed upload reaches its caller.
+                Assert.Throws(Of FileNotFoundException)(Sub() FtpUploadFile(Path.GetTempPath & "missing.mdb", "ftp://localhost/x.mdb", "u", "p"))
                 role = 1
                 ' Restoring ends the program; answered No, nothing is touched.
                 Answers.Enqueue(DialogResult.No)
