@@ -15,9 +15,9 @@ Public Class rpt_PAL
         End If
         Dim cat As New PAL
         cat.Subreports("cr").DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-        cat.Subreports("cr").DataSourceConnections.Item(0).SetLogon("admin", "<password>")
+        cat.Subreports("cr").DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
         cat.Subreports("dr").DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-        cat.Subreports("dr").DataSourceConnections.Item(0).SetLogon("admin", "<password>")
+        cat.Subreports("dr").DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
         ' Debit side takes group types 3 and 5, credit side 2 and 4; the cut-off runs to 23:59:59
         ' so the whole chosen day counts, matching the SQL totals below.
         cat.Subreports("dr").RecordSelectionFormula = "{trans.dt}<= CDateTime (" & tto.Value.Year & ", " & tto.Value.Month & ", " & tto.Value.Day & ", 23, 59, 59) and ({Grp.typ}=3 or {Grp.typ}=5)"
@@ -25,12 +25,12 @@ Public Class rpt_PAL
         cat.DataDefinition.FormulaFields("sobal").Text = Val(ostck.Text)
         Dim drtotal As Double
         Dim crtotal As Double
-        md.sql = "Select sum(trans.dr)-sum(trans.cr) from (((trans left join ledger on ((trans.ledger=ledger.id))) left join grp on ((ledger.grp=grp.id)))) where (grp.typ=3 or grp.typ=5) and trans.dt<=#" & Format(tto.Value, "yyyy-MM-dd") & "#"
+        md.sql = "Select sum(trans.dr)-sum(trans.cr) from (((trans left join ledger on ((trans.ledger=ledger.id))) left join grp on ((ledger.grp=grp.id)))) where (grp.typ=3 or grp.typ=5) and trans.dt<=#" & Format(tto.Value, "yyyy-MM-dd") & " 23:59:59#"
         ' Debit total adds opening stock, e.g. a debit balance of 500 plus opening stock of 100
         ' gives 600.
         drtotal = Val(md.ec & "DSG") + Val(ostck.Text)
         cat.DataDefinition.FormulaFields("drtotal").Text = drtotal
-        md.sql = "Select sum(trans.cr)-sum(trans.dr) from (((trans left join ledger on ((trans.ledger=ledger.id))) left join grp on ((ledger.grp=grp.id)))) where (grp.typ=2 or grp.typ=4) and trans.dt<=#" & Format(tto.Value, "yyyy-MM-dd") & "#"
+        md.sql = "Select sum(trans.cr)-sum(trans.dr) from (((trans left join ledger on ((trans.ledger=ledger.id))) left join grp on ((ledger.grp=grp.id)))) where (grp.typ=2 or grp.typ=4) and trans.dt<=#" & Format(tto.Value, "yyyy-MM-dd") & " 23:59:59#"
         ' Credit total adds closing stock, e.g. 800 plus 50 gives 850, so against 600 the profit
         ' is 250 and the total 850.
         crtotal = Val(md.ec & "DSG") + Val(cstck.Text)
@@ -48,7 +48,7 @@ Public Class rpt_PAL
         End If
         If frm_main.chk(1) Then
             ' The single quotes make the text a Crystal string literal.
-            cat.DataDefinition.FormulaFields("location").Text = Chr(39) & frm_main.lh_f & Chr(39)
+            cat.DataDefinition.FormulaFields("location").Text = Chr(39) & Replace(frm_main.lh_f, "'", "''") & Chr(39)
         Else
             cat.DataDefinition.FormulaFields("location").Text = Chr(39) & "" & Chr(39)
         End If

@@ -16,7 +16,7 @@ Public Class rpt_closingbalance
                 End If
                 ' At most one of DR and CR is positive, so a zero balance leaves both blank.
                 ' Column 3 adds into previous(0) and column 4 into previous(1).
-                If k > 2 And Val(rs.Item(k)) > 0 Then
+                If k > 2 AndAlso Val(rs.Item(k)) > 0 Then
                     grd.Rows(i).Cells(k).Value = rs.Item(k)
                     previous(k - 3) += rs.Item(k)
                 End If
@@ -34,7 +34,7 @@ Public Class rpt_closingbalance
     End Sub
 
     Private Sub rpt_closingbalance_Resize(sender As Object, e As EventArgs) Handles Me.Resize
-        Me.grd.Height = Me.Height - Me.grd.Left - 20
+        Me.grd.Height = Me.Height - Me.grd.Top - 20
     End Sub
 
     Private Sub rpt_closingbalance_Closed(sender As Object, e As EventArgs) Handles Me.Closed

@@ -9,12 +9,14 @@ Public Class rpt_ewaybill
         End If
         sql = "Select party.gsttin,party.party,party.addr from party inner join sales on party.id=sales.party where sales.id=" & Val(bno.Text)
         r()
+        ' A bill with no sale leaves the party fields empty.
+        gsttin.Text = "" : party.Text = "" : address.Text = ""
         While rs.Read
             ' Columns are read by position, so they must stay in the same order as the select
             ' list: gsttin, party, addr.
-            gsttin.Text = rs(0)
-            party.Text = rs(1)
-            address.Text = rs(2)
+            gsttin.Text = rs(0) & ""
+            party.Text = rs(1) & ""
+            address.Text = rs(2) & ""
         End While
         ' One row per HSN and tax-rate set. Amount is outward quantity times price summed, e.g. 3
         ' × 50 plus 2 × 25 gives 200. The same HSN at different rates gives separate rows.

@@ -14,19 +14,19 @@ Public Class rpt_invoice
     Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Val gives 0 for blank or non-numeric text, so this stops only when neither box holds a
         ' positive number.
-        If Val(frm.Text) = 0 And Val(tto.Text) = 0 Then
+        If Val(frm.Text) <= 0 And Val(tto.Text) <= 0 Then
             MsgBox("Enter the Invoice Number to Print!")
             frm.Focus()
             Exit Sub
         End If
         Dim inv As New Invoice
         inv.DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-        inv.DataSourceConnections.Item(0).SetLogon("admin", "<DB_PASSWORD>")
+        inv.DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
         ' One number selects just that invoice; both give an inclusive range, e.g. 5 and 9 select
         ' ids 5 to 9.
-        If Val(frm.Text) > 0 And Val(tto.Text) = 0 Then
+        If Val(frm.Text) > 0 And Val(tto.Text) <= 0 Then
             inv.RecordSelectionFormula = "{sales.id}=" & Val(frm.Text)
-        ElseIf Val(frm.Text) = 0 And Val(tto.Text) > 0 Then
+        ElseIf Val(frm.Text) <= 0 And Val(tto.Text) > 0 Then
             inv.RecordSelectionFormula = "{sales.id}=" & Val(tto.Text)
         ElseIf Val(frm.Text) > 0 And Val(tto.Text) > 0 Then
             inv.RecordSelectionFormula = "{sales.id}>=" & Val(frm.Text) & " and {sales.id}<=" & Val(tto.Text)
@@ -36,7 +36,7 @@ Public Class rpt_invoice
         If frm_main.chk(1) = True Then
             ' The heading goes in as a quoted report string; when the setting is off it becomes an
             ' empty string.
-            inv.DataDefinition.FormulaFields("location").Text = "'" & frm_main.lh_f & "'"
+            inv.DataDefinition.FormulaFields("location").Text = "'" & Replace(frm_main.lh_f, "'", "''") & "'"
         Else
             inv.DataDefinition.FormulaFields("location").Text = "''"
         End If

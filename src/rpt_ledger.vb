@@ -53,7 +53,7 @@ Public Class rpt_ledger
         End If
 
 
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And lst.Items.Count > 0 Then
 
             If lst.SelectedIndex = lst.Items.Count - 1 Then
                 lst.SelectedIndex = 0
@@ -73,7 +73,7 @@ Public Class rpt_ledger
 
     End Sub
 
-    Private Sub ledger_settings_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave
+    Private Sub ledger_settings_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ledger.Leave
         On Error Resume Next
         If (ActiveControl.Name <> lst.Name) Then
 
@@ -128,14 +128,14 @@ Public Class rpt_ledger
         With rep
 
             .DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-            .DataSourceConnections.Item(0).SetLogon("admin", "<password>")
+            .DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
             ' Covers whole days, from midnight of the start date to 23:59:59 of the end date.
             .RecordSelectionFormula = "{ledger1.id}=" & Val(ledger.Text) & " and {trans1.dt}<= CDateTime (" & tto.Value.Year & ", " & tto.Value.Month & ", " & tto.Value.Day & ", 23, 59, 59) and {trans1.dt}>= CDateTime (" & frm.Value.Year & ", " & frm.Value.Month & ", " & frm.Value.Day & ", 00, 00, 00)"
 
             .Refresh()
             ' Sent as quoted text with two decimals, so 1234.5 shows as '1,234.50'.
             .DataDefinition.FormulaFields("oo").Text = "'" & FormatNumber(opb, 2) & "'"
-            If frm_main.chk(1) Then .DataDefinition.FormulaFields("location").Text = "'" & frm_main.lh_f & "'" Else .DataDefinition.FormulaFields("location").Text = "''"
+            If frm_main.chk(1) Then .DataDefinition.FormulaFields("location").Text = "'" & Replace(frm_main.lh_f, "'", "''") & "'" Else .DataDefinition.FormulaFields("location").Text = "''"
 
             .DataDefinition.FormulaFields("heading").Text = "'Ledger Report From " & Format(frm.Value, "dd.MMM.yyyy") & "    To " & Format(tto.Value, "dd.MMM.yyyy") & "'"
 

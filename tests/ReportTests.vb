@@ -12,6 +12,16 @@ Public Class ReportTests
         Forms.acc_payment.Close()
     End Sub
 
+    ' Runs a report with a sale of 100 posted at 10:00 on 31 January 2018, and returns what it shows.
+    Private Shared Function Timed(report As Action, f As Form) As String
+        sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values(99999,2,'2018-01-31 10:00:00',100,0,'Timed sale',2,1)"
+        EXEC()
+        report()
+        sql = "Delete from trans where id=99999"
+        EXEC()
+        Return Viewer(f)
+    End Function
+
     <Fact>
     Sub LedgerReportWithOpeningBalance()
         Run(Sub()
@@ -22,6 +32,9 @@ Public Class ReportTests
                 Menu(Forms.frm_main.LedgerReportToolStripMenuItem)
                 Dim f = Forms.rpt_ledger
                 Assert.Equal({"Select the Ledger!"}, Click(f.Button1))
+                ' Down with no matching ledger in the list.
+                f.ledger.Text = "no such ledger"
+                Key(f.ledger, Keys.Down)
                 f.ledger.Text = l & " - Ledger Party"
                 f.frm.Value = New Date(2018, 2, 1)
                 f.tto.Value = New Date(2018, 2, 28)
@@ -47,6 +60,12 @@ Public Class ReportTests
                 f.frm.Text = "3"
                 Click(f.Button1)
                 Assert.Contains("Selection: {sales.id}>=3 and {sales.id}<=7", Viewer(f))
+                ' A letter head path with a quote stays one report string.
+                Forms.frm_main.chk(1) = True
+                Forms.frm_main.lh_f = "/home/o'neil/head.jpg"
+                Click(f.Button1)
+                Forms.frm_main.chk(1) = False
+                Assert.Contains("location = '/home/o''neil/head.jpg'", Viewer(f))
                 f.Close()
             End Sub)
     End Sub
@@ -65,6 +84,14 @@ Public Class ReportTests
                 Assert.Equal("Way Party", f.party.Text)
                 Assert.Equal(800.0, f.grd.Rows(0).Cells("Amount").Value)
                 Assert.Equal(6.0, f.grd.Rows(0).Cells("CGST").Value)
+                ' A party stored without GSTIN and address.
+                sql = "Update party set gsttin=null, addr=null where party='Way Party'"
+                EXEC()
+                Click(f.Button1)
+                Assert.Equal("", f.gsttin.Text)
+                Assert.Equal("Way Party", f.party.Text)
+                sql = "Update party set gsttin='32WAYPA1234W1Z5', addr='-' where party='Way Party'"
+                EXEC()
                 f.Close()
             End Sub)
     End Sub
@@ -83,6 +110,18 @@ Public Class ReportTests
                                   Return Forms.rpt_closingbalance.grd.Rows.Cast(Of DataGridViewRow).First(Function(x) x.Cells(0).Value = l).Cells(3).Value
                               End Function
                 Assert.Equal(236.0, balance())
+                ' The grid ends 20 px above the window's bottom edge, the total row with it.
+                Assert.Equal(Forms.rpt_closingbalance.Height - 20, Forms.rpt_closingbalance.grd.Bottom)
+                Forms.rpt_closingbalance.Close()
+                ' A ledger whose group is gone is listed too.
+                Dim g = Val(Q("Select max(id) from ledger") & "") + 1
+                sql = "Insert into ledger(id,ledger,grp) values(?,'No Group',999)"
+                EXEC(g)
+                sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid) values((Select max(id)+1 from trans),?,'2012-12-12',0,50,'By Opening Balance',0,1)"
+                EXEC(g)
+                Menu(Forms.frm_main.ClosingBalanceToolStripMenuItem)
+                Click(Forms.rpt_closingbalance.Button1)
+                Assert.Contains(Forms.rpt_closingbalance.grd.Rows.Cast(Of DataGridViewRow), Function(x) x.Cells(2).Value = "No Group" AndAlso x.Cells(3).Value = 50.0)
                 Forms.rpt_closingbalance.Close()
                 Menu(Forms.frm_main.EditSalesToolStripMenuItem)
                 Forms.edt_sales.typ.SelectedIndex = 0
@@ -112,6 +151,8 @@ Public Class ReportTests
                 Assert.Contains("loss = 00.00" & vbCrLf, v)
                 Assert.Contains("total = 1050" & vbCrLf, v)
                 Assert.Contains("{Grp.typ}=2 or {Grp.typ}=4", v)
+                ' A posting timed later on the last day counts in the totals too.
+                Assert.Contains("crtotal = 1150" & vbCrLf, Timed(Sub() Click(f.Button1), f))
                 f.Close()
             End Sub)
     End Sub
@@ -138,6 +179,7 @@ Public Class ReportTests
                 Assert.Contains("loss = 1250" & vbCrLf, v)
                 Assert.Contains("total = 7000" & vbCrLf, v)
                 Assert.Contains("{Grp.typ}=1", v)
+                Assert.Contains("crtotal = 1150" & vbCrLf, Timed(Sub() Click(f.Button1), f))
                 f.Close()
             End Sub)
     End Sub
