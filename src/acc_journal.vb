@@ -56,7 +56,7 @@ Public Class acc_journal
                 blst.SelectedIndex = blst.SelectedIndex - 1
             End If
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And blst.Items.Count > 0 Then
             If blst.SelectedIndex = blst.Items.Count - 1 Then
                 blst.SelectedIndex = 0
             Else
@@ -117,7 +117,7 @@ Public Class acc_journal
                 tlst.SelectedIndex = tlst.SelectedIndex - 1
             End If
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And tlst.Items.Count > 0 Then
             If tlst.SelectedIndex = tlst.Items.Count - 1 Then
                 tlst.SelectedIndex = 0
             Else
@@ -447,6 +447,7 @@ How this transaction is registered\par
             sql = ""
             sql = details.Text.Substring(details.SelectionStart)
             If sql.IndexOf(" ") < 0 Then
+                sql = ""
             Else
                 sql = sql.Substring(sql.IndexOf(" "))
             End If

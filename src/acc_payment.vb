@@ -53,7 +53,7 @@ Public Class acc_payment
                 blst.SelectedIndex = blst.SelectedIndex - 1
             End If
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And blst.Items.Count > 0 Then
             If blst.SelectedIndex = blst.Items.Count - 1 Then
                 blst.SelectedIndex = 0
             Else
@@ -132,7 +132,7 @@ Public Class acc_payment
                 tlst.SelectedIndex = tlst.SelectedIndex - 1
             End If
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And tlst.Items.Count > 0 Then
             If tlst.SelectedIndex = tlst.Items.Count - 1 Then
                 tlst.SelectedIndex = 0
             Else
@@ -455,7 +455,7 @@ Public Class acc_payment
             sql = ""
             sql = details.Text.Substring(details.SelectionStart)
             If (sql.IndexOf(" ") < 0) Then
-
+                sql = ""
             Else
                 sql = sql.Substring(sql.IndexOf(" "))
             End If

@@ -46,7 +46,7 @@ Public Class acc_receipt
             ' the last item wraps to the first.
             If blst.SelectedIndex < 1 Then blst.SelectedIndex = blst.Items.Count - 1 Else blst.SelectedIndex -= 1
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And blst.Items.Count > 0 Then
             If blst.SelectedIndex = blst.Items.Count - 1 Then blst.SelectedIndex = 0 Else blst.SelectedIndex += 1
         End If
         If e.KeyCode = Keys.Enter Then
@@ -102,7 +102,7 @@ Public Class acc_receipt
         If e.KeyCode = Keys.Up Then
             If tlst.SelectedIndex < 1 Then tlst.SelectedIndex = tlst.Items.Count - 1 Else tlst.SelectedIndex -= 1
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And tlst.Items.Count > 0 Then
             If tlst.SelectedIndex = tlst.Items.Count - 1 Then tlst.SelectedIndex = 0 Else tlst.SelectedIndex += 1
         End If
         If e.KeyCode = Keys.Enter Then
@@ -363,8 +363,8 @@ Public Class acc_receipt
             md.sql = ""
             md.sql = details.Text.Substring(details.SelectionStart)
             ' The rest of the current word after the caret is dropped, keeping the text from its
-            ' first space on.
-            If md.sql.IndexOf(" ") < 0 Then Else md.sql = md.sql.Substring(md.sql.IndexOf(" "))
+            ' first space on, or nothing when it is the last word.
+            If md.sql.IndexOf(" ") < 0 Then md.sql = "" Else md.sql = md.sql.Substring(md.sql.IndexOf(" "))
             po = s2.Length
             details.Text = s2 & md.sql
             details.SelectionStart = po

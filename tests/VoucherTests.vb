@@ -30,6 +30,11 @@ Public Class VoucherTests
                     Dim c = Function(n As String) f.Controls.Find(n, True)(0)
                     Dim first = Voucher(s.Item1, f, day, "2 - Sales", "8 - Other Charges", 90, "First of the day")
                     Dim tr = Voucher(s.Item1, f, day, "2 - Sales", "8 - Other Charges", 70, "Wrong posting moved")
+                    ' Down with no matching ledger in either list.
+                    For Each box In {"bledger", "tledger"}
+                        c(box).Text = "no such ledger"
+                        Key(c(box), Keys.Down)
+                    Next
                     ' Picked as the user picks a day: the picker keeps the time of day.
                     CType(c("dt"), DateTimePicker).Value = day.AddHours(10)
                     DoubleClick(c("grd"), 1, 0)
