@@ -33,7 +33,7 @@ Public Class trans_Sales_Cash
                 lst.SelectedIndex = lst.SelectedIndex - 1
             End If
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And lst.Items.Count > 0 Then
             If lst.SelectedIndex = lst.Items.Count - 1 Then
                 lst.SelectedIndex = 0
             Else
@@ -224,6 +224,8 @@ nxt:
         price.Text = ""
         gst.Text = ""
         tot.Text = ""
+        amt.Text = ""
+        agst.Text = ""
         product.Text = ""
         product.Focus()
     End Sub
@@ -250,7 +252,7 @@ nxt:
             product.Focus()
             Exit Sub
         End If
-        ledger = ll(Val(party.Text))
+        If Val(party.Text) <= UBound(ll) Then ledger = ll(Val(party.Text))
         sql = "Select max(id) from sales"
         ' The next bill number is max + 1; the same number labels every trans and stock_trans row
         ' of this bill.
@@ -269,7 +271,7 @@ nxt:
             If Val(tgamt.Text) > 0 Then
                 sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid,yy) values(" & b & "," & a_cgst & ",'" & Format(Now, "yyyy-MM-dd") & "'," & Math.Round(Val(tgamt.Text) / 2, 2) & ",0,'By GST of Bill No : " & a & "',5," & uid & ",0)"
                 exec()
-                sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid,yy) values(" & b & "," & a_sgst & ",'" & Format(Now, "yyyy-MM-dd") & "'," & Math.Round(Val(tgamt.Text) / 2, 2) & ",0,'By GST of Bill No : " & a & "',5," & uid & ",0)"
+                sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid,yy) values(" & b & "," & a_sgst & ",'" & Format(Now, "yyyy-MM-dd") & "'," & Val(tgamt.Text) - Math.Round(Val(tgamt.Text) / 2, 2) & ",0,'By GST of Bill No : " & a & "',5," & uid & ",0)"
                 exec()
             End If
         Else
@@ -295,7 +297,8 @@ nxt:
         Next
 
         ' Rebuilds the form from the designer to reset all inputs and totals, then reloads the
-        ' product list for the next bill.
+        ' product list for the next bill. The old controls are disposed so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Me.Controls.Clear()
         InitializeComponent()
         trans_sales_cash_Load(e, e)
@@ -309,6 +312,7 @@ nxt:
         r()
         While rs.Read
             srch1.Add(rs(0) & " - " & rs(1))
+            If rs(0) > UBound(ll) Then ReDim Preserve ll(rs(0))
             ll(rs(0)) = rs(2)
         End While
 

@@ -60,7 +60,7 @@ Public Class trans_employee
                 lst.SelectedIndex = lst.SelectedIndex - 1
             End If
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And lst.Items.Count > 0 Then
             If lst.SelectedIndex = lst.Items.Count - 1 Then
                 lst.SelectedIndex = 0
             Else
@@ -119,6 +119,8 @@ Public Class trans_employee
         r()
         Dim dtbScr As New DataTable()
         dtbScr.Load(rs)
+        ' The Balance column of an earlier employee goes with the old columns.
+        grd.Columns.Clear()
         grd.DataSource = dtbScr
         grd.Columns(0).Width = 30
         grd.Columns(1).Width = 100

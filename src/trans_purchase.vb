@@ -14,6 +14,7 @@ Public Class trans_purchase
 
         Do While rs.Read
             srch1.Add(rs(0) & " - " & rs(1))
+            If rs(0) > UBound(ll) Then ReDim Preserve ll(rs(0))
             ll(rs(0)) = rs(2)
         Loop
     End Sub
@@ -95,7 +96,8 @@ Public Class trans_purchase
         EXEC()
         strwrds(details.Text, 3)
         ' Rebuilding the controls clears every field; the load step then refills the party list
-        ' and resets the date.
+        ' and resets the date. The old controls are disposed so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Controls.Clear()
         InitializeComponent()
         trans_purchase_Load(e, e)
@@ -125,7 +127,7 @@ Public Class trans_purchase
                 plst.SelectedIndex -= 1
             End If
         End If
-        If (e.KeyCode = Keys.Down) Then
+        If (e.KeyCode = Keys.Down) And plst.Items.Count > 0 Then
             If plst.SelectedIndex = plst.Items.Count - 1 Then
                 plst.SelectedIndex = 0
             Else
@@ -206,6 +208,7 @@ Public Class trans_purchase
 
         Do While rs.Read
             srch1.Add(rs(0) & " - " & rs(1))
+            If rs(0) > UBound(ll) Then ReDim Preserve ll(rs(0))
             ll(rs(0)) = rs(2)
         Loop
     End Sub

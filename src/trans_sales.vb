@@ -29,7 +29,7 @@ Public Class trans_sales
                 lst.SelectedIndex = lst.SelectedIndex - 1
             End If
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And lst.Items.Count > 0 Then
             If lst.SelectedIndex = lst.Items.Count - 1 Then
                 lst.SelectedIndex = 0
             Else
@@ -119,7 +119,7 @@ Public Class trans_sales
                 plst.SelectedIndex = plst.SelectedIndex - 1
             End If
         End If
-        If e.KeyCode = Keys.Down Then
+        If e.KeyCode = Keys.Down And plst.Items.Count > 0 Then
             If plst.SelectedIndex = plst.Items.Count - 1 Then
                 plst.SelectedIndex = 0
             Else
@@ -187,6 +187,7 @@ Public Class trans_sales
         While md.rs.Read()
             ' The party list entries read "<id> - <name>", so Val of the text gives the party id.
             srch1.Add(md.rs(0) & " - " & md.rs(1))
+            If md.rs(0) > UBound(ll) Then ReDim Preserve ll(md.rs(0))
             ll(md.rs(0)) = md.rs(2)
         End While
 
@@ -276,6 +277,8 @@ Public Class trans_sales
         price.Text = ""
         gst.Text = ""
         tot.Text = ""
+        amt.Text = ""
+        agst.Text = ""
         product.Text = ""
         TextBox1.Text = ""
         product.Focus()
@@ -308,7 +311,7 @@ Public Class trans_sales
             product.Focus()
             Exit Sub
         End If
-        ' ll holds indexes 0 to 500, so the party id must fall in that range.
+        ' ll holds an index for each party id loaded.
         ledger = ll(Val(party.Text))
         md.sql = "Select max(id) from sales"
         ' The bill number is fixed before any insert because the ledger details text quotes it.
@@ -330,10 +333,10 @@ Public Class trans_sales
         If igst.Checked = False Then
             If Val(tgamt.Text) > 0 Then
                 ' CGST and SGST each get half of the bill's GST. For example, 27 becomes 13.5 and
-                ' 13.5. Each half is rounded on its own.
+                ' 13.5. SGST takes what CGST's rounded half leaves, so 0.05 becomes 0.02 and 0.03.
                 md.sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid,yy) values(" & trno & "," & md.a_cgst & ",'" & Format(Now(), "yyyy-MM-dd") & "'," & Math.Round(Val(tgamt.Text) / 2, 2) & ",0" & ",'By GST of Bill No : " & maxbno & "',5," & md.uid & ",0)"
                 md.EXEC()
-                md.sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid,yy) values(" & trno & "," & md.a_sgst & ",'" & Format(Now(), "yyyy-MM-dd") & "'," & Math.Round(Val(tgamt.Text) / 2, 2) & ",0" & ",'By GST of Bill No : " & maxbno & "',5," & md.uid & ",0)"
+                md.sql = "Insert into trans(id,ledger,dt,cr,dr,details,typ,uid,yy) values(" & trno & "," & md.a_sgst & ",'" & Format(Now(), "yyyy-MM-dd") & "'," & Val(tgamt.Text) - Math.Round(Val(tgamt.Text) / 2, 2) & ",0" & ",'By GST of Bill No : " & maxbno & "',5," & md.uid & ",0)"
                 md.EXEC()
             End If
         Else
@@ -368,7 +371,8 @@ Public Class trans_sales
         rpt_invoice.frm.Text = maxbno
         ' The form is rebuilt from scratch for the next bill, and Load refills the search lists.
         ' The bill number is handed to rpt_invoice through frm.Text before its Button1_Click is
-        ' run.
+        ' run. The old controls are disposed, not only removed, so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Controls.Clear()
         InitializeComponent()
         trans_sales_Load(e, e)
@@ -384,6 +388,7 @@ Public Class trans_sales
         md.r()
         While md.rs.Read()
             srch1.Add(md.rs(0) & " - " & md.rs(1))
+            If md.rs(0) > UBound(ll) Then ReDim Preserve ll(md.rs(0))
             ll(md.rs(0)) = md.rs(2)
         End While
     End Sub

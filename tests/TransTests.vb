@@ -4,13 +4,18 @@ Public Class TransTests
         Run(Sub()
                 Dim p = NewParty("Bill Party", "32BILLP1234B1Z5")
                 Dim g = NewProduct("Cement", 100, 18)
+                Dim pin = NewProduct("Pin", 1, 5)
                 sql = "Update products set unit='Bag' where id=?"
                 EXEC(Val(Mid(g, 2)))
                 ' Each line shows its own product's unit.
+                Dim old As Control = Nothing
                 Dim b = Sell(p, {(g, 3.0), (NewProduct("Chair", 500, 18), 1.0)}, before:=Sub()
                                                                                         Dim u = Forms.trans_sales.grd.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("gunit").Value)
                                                                                         Assert.Equal({"Bag", "Nos"}, u)
+                                                                                        old = Forms.trans_sales.grd
                                                                                     End Sub)
+                ' The screen is rebuilt for the next bill; the old controls are freed.
+                Assert.True(old.IsDisposed)
                 Dim tr = Q("Select trans from sales where id=?", b)
                 Assert.Equal(944.0, Q("Select amt from sales where id=?", b))
                 Assert.Equal(944.0, Q("Select sum(dr) from trans where id=?", tr))
@@ -20,6 +25,11 @@ Public Class TransTests
                 Assert.Equal(72.0, Q("Select cr from trans where id=? and ledger=5", tr))
                 Assert.Equal(3.0, Q("Select outward from stock_trans where bno=? and prod=?", b, Val(Mid(g, 2))))
                 Assert.Contains("{sales.id}=" & b, Viewer(Forms.rpt_invoice))
+                Forms.rpt_invoice.Close()
+                ' A tax of 0.05 splits 0.02 and 0.03, and the bill still balances.
+                b = Sell(p, {(pin, 1.0)})
+                tr = Q("Select trans from sales where id=?", b)
+                Assert.Equal(Q("Select sum(dr) from trans where id=?", tr), Q("Select sum(cr) from trans where id=?", tr))
                 Forms.rpt_invoice.Close()
                 Forms.trans_sales.Close()
             End Sub)
@@ -50,6 +60,11 @@ Public Class TransTests
                 Assert.Equal(472.0, Q("Select dr from trans where id=? and ledger=1", tr))
                 Assert.EndsWith("Party : Walk-in Customer", Q("Select details from trans where id=? and ledger=2", tr))
                 Assert.Equal(Val(Mid(g, 2)), Q("Select prod from stock_trans where bno=?", b))
+                ' A name that starts with a number above 500, and a product with no match.
+                Dim n = Sell("777 Lake Road Stores", {(g, 1.0)}, cash:=True)
+                Assert.EndsWith("Party : 777 Lake Road Stores", Q("Select details from trans where id=(Select trans from sales where id=?) and ledger=2", n))
+                Forms.trans_Sales_Cash.product.Text = "no such product"
+                Key(Forms.trans_Sales_Cash.product, Keys.Down)
                 Forms.trans_Sales_Cash.Close()
             End Sub)
     End Sub
@@ -71,7 +86,33 @@ Public Class TransTests
                 ' Below the actual cost of 50.
                 Assert.Equal({"Check the price!"}, Click(f.Button1))
                 Assert.Equal({"Select the Products!"}, Click(f.Button4))
+                ' Down with nothing matching, in both lists.
+                For Each box As TextBox In {f.party, f.product}
+                    box.Text = "no such entry"
+                    Key(box, Keys.Down)
+                Next
+                ' After a line, a product whose price stays zero is refused.
+                f.party.Text = p
+                f.product.Text = g
+                Key(f.product, Keys.Enter)
+                f.qty.Text = "1"
+                Assert.Empty(Click(f.Button1))
+                sql = "Update products set price=0, acost=0 where id=?"
+                EXEC(Val(Mid(g, 2)))
+                f.product.Text = g
+                Key(f.product, Keys.Enter)
+                f.qty.Text = "1"
+                Assert.Equal({"Enter the Valid Price!"}, Click(f.Button1))
                 f.Close()
+                ' A party whose id is above 500 is billed to its own ledger.
+                sql = "Update party set id=600 where id=?"
+                EXEC(Val(p))
+                Dim b = Sell("600 - Cheap Party", {(NewProduct("Mug", 80, 18), 1.0)})
+                Assert.Equal(94.4, Q("Select dr from trans where id=(Select trans from sales where id=?) and ledger=(Select ledger from party where id=600)", b))
+                Forms.rpt_invoice.Close()
+                Forms.trans_sales.Close()
+                sql = "Update party set id=? where id=600"
+                EXEC(Val(p))
             End Sub)
     End Sub
 
@@ -81,7 +122,16 @@ Public Class TransTests
                 Menu(Forms.frm_main.OutwardToolStripMenuItem)
                 Dim f = Forms.trans_purchase
                 Assert.Equal({"Select the Party!"}, Click(f.Button4))
-                f.party.Text = NewParty("Supplier", "32SUPPL1234S1Z5")
+                f.Close()
+                ' A supplier whose id is above 500; Down with no match in the list.
+                Dim s = NewParty("Supplier", "32SUPPL1234S1Z5")
+                sql = "Update party set id=700 where id=?"
+                EXEC(Val(s))
+                Menu(Forms.frm_main.OutwardToolStripMenuItem)
+                f = Forms.trans_purchase
+                f.party.Text = "no such supplier"
+                Key(f.party, Keys.Down)
+                f.party.Text = "700 - Supplier"
                 f.tamt.Text = "1000"
                 f.cgst.Text = "90"
                 f.sgst.Text = "90"
@@ -92,7 +142,10 @@ Public Class TransTests
                 Assert.Equal(1180.0, Q("Select sum(cr) from trans where id=?", tr))
                 Assert.Equal(1000.0, Q("Select dr from trans where id=? and ledger=3", tr))
                 Assert.Equal(90.0, Q("Select dr from trans where id=? and ledger=4", tr))
+                Assert.Equal(1180.0, Q("Select cr from trans where id=? and ledger=(Select ledger from party where id=700)", tr))
                 Forms.trans_purchase.Close()
+                sql = "Update party set id=? where id=700"
+                EXEC(Val(s))
             End Sub)
     End Sub
 
@@ -116,8 +169,14 @@ Public Class TransTests
                 Dim emp = Q("Select id from employee where nme='Suma'")
                 Menu(Forms.frm_main.SQLToolStripMenuItem1)
                 Dim f = Forms.trans_employee
-                f.nme.Text = "Suma"
-                Key(f.nme, Keys.Enter)
+                f.nme.Text = "no such employee"
+                Key(f.nme, Keys.Down)
+                ' Picked twice, the employee's postings show one Balance column.
+                For n = 1 To 2
+                    f.nme.Text = "Suma"
+                    Key(f.nme, Keys.Enter)
+                Next
+                Assert.Equal(1, f.grd.Columns.Cast(Of DataGridViewColumn).Count(Function(x) x.HeaderText = "Balance"))
                 f.wdays.Text = "30"
                 f.adays.Text = "3"
                 Assert.Equal("27000", f.nsalary.Text)
