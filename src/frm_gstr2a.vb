@@ -43,7 +43,8 @@ Public Class frm_gstr2a
         ' ''' and details of items
 
 
-        Dim jsonResults1 As JArray = JArray.Parse(jsonResults.SelectToken("b2b").ToString)
+        ' A period with no B2B invoices has no b2b section.
+        Dim jsonResults1 As JArray = JArray.Parse(If(jsonResults.SelectToken("b2b"), New JArray).ToString)
         ' Each invoice gets one grid row, and the supplier's ctin is repeated on each of its rows.
         For Each operation As JToken In jsonResults1
 
@@ -127,6 +128,8 @@ Public Class frm_gstr2a
             ' Doubling quotes keeps a GSTIN with an apostrophe inside the SQL literal.
             sql = "Select id,party from party where gsttin='" & Replace(CStr(grd.Rows(grd.CurrentRow.Index).Cells("gstin").Value), "'", "''") & "'"
             r()
+            ' The party of an earlier row is cleared first.
+            .party.Text = ""
             ' When several parties share the GSTIN, the last one read fills the box.
             While rs.Read
                 .party.Text = rs(0) & " - " & rs(1)

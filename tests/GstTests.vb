@@ -5,7 +5,7 @@ Public Class GstTests
                 Dim b = Sell(NewParty("Json Party", "32JSONP1234J1Z5"), {(NewProduct("Wire", 100, 18), 3.0)})
                 Forms.rpt_invoice.Close()
                 Forms.trans_sales.Close()
-                Dim i = Sell(NewParty("Json Far", "29JSONF1234J1Z5"), {(NewProduct("Cable", 50, 12), 2.0)}, igst:=True)
+                Dim i = Sell(NewParty("Json Far", "07JSONF1234J1Z5"), {(NewProduct("Cable", 50, 12), 2.0)}, igst:=True)
                 Forms.rpt_invoice.Close()
                 Forms.trans_sales.Close()
                 Sell("1 - Walk-in", {(NewProduct("Tape", 20, 18), 1.0)}, cash:=True)
@@ -30,8 +30,8 @@ Public Class GstTests
                 Assert.Equal(18.0, CDbl(d("rt")))
                 Assert.Equal(300.0, CDbl(d("txval")))
                 Assert.Equal(27.0, CDbl(d("camt")))
-                Dim far = b2b.First(Function(x) x("ctin").ToString = "29JSONF1234J1Z5")("inv")(0)
-                Assert.Equal("29", far("pos").ToString)
+                Dim far = b2b.First(Function(x) x("ctin").ToString = "07JSONF1234J1Z5")("inv")(0)
+                Assert.Equal("07", far("pos").ToString)
                 Assert.Equal(12.0, CDbl(far("itms")(0)("itm_det")("iamt")))
                 Assert.Equal(0.0, CDbl(far("itms")(0)("itm_det")("camt")))
                 ' Export copies the processed file where the user saves it.
@@ -58,7 +58,8 @@ Public Class GstTests
                 Dim js = Path.GetTempPath & "gstr2a-test.json"
                 File.WriteAllText(js, "{""gstin"":""32AAAAA0000A1Z5"",""fp"":""112026"",""b2b"":[{""ctin"":""32GSTSU1234G1Z5"",""inv"":[" &
                     "{""inum"":""A1"",""idt"":""20-11-2026"",""val"":1180,""pos"":""32"",""rchrg"":""N"",""inv_typ"":""R"",""itms"":[{""num"":1801,""itm_det"":{""txval"":1000,""rt"":18,""camt"":90,""samt"":90,""iamt"":0,""csamt"":0}}]}," &
-                    "{""inum"":""A2"",""idt"":""03-11-2026"",""val"":590,""pos"":""32"",""rchrg"":""N"",""inv_typ"":""R"",""itms"":[{""num"":1801,""itm_det"":{""txval"":500,""rt"":18,""camt"":45,""samt"":45,""iamt"":0,""csamt"":0}}]}]}]}")
+                    "{""inum"":""A2"",""idt"":""03-11-2026"",""val"":590,""pos"":""32"",""rchrg"":""N"",""inv_typ"":""R"",""itms"":[{""num"":1801,""itm_det"":{""txval"":500,""rt"":18,""camt"":45,""samt"":45,""iamt"":0,""csamt"":0}}]}]}," &
+                    "{""ctin"":""32NEWSU1234N1Z5"",""inv"":[{""inum"":""N1"",""idt"":""05-11-2026"",""val"":118,""pos"":""32"",""rchrg"":""N"",""inv_typ"":""R"",""itms"":[{""num"":1801,""itm_det"":{""txval"":100,""rt"":18,""camt"":9,""samt"":9,""iamt"":0,""csamt"":0}}]}]}]}")
                 Menu(Forms.frm_main.ImportVarifyToolStripMenuItem)
                 Dim f = Forms.frm_gstr2a
                 FileAnswer = js
@@ -72,7 +73,14 @@ Public Class GstTests
                 Assert.Equal("45", Forms.trans_purchase.cgst.Text)
                 ' The file's dates are dd-MM-yyyy.
                 Assert.Equal(New Date(2026, 11, 3), Forms.trans_purchase.dt.Value.Date)
+                ' A supplier with no party here does not keep the earlier row's party.
+                DoubleClick(f.grd, 2, 0)
+                Assert.Equal("Create a new party with GSTIN 32NEWSU1234N1Z5", Forms.trans_purchase.party.Text)
                 Forms.trans_purchase.Close()
+                ' A period with no B2B invoices.
+                File.WriteAllText(js, "{""gstin"":""32AAAAA0000A1Z5"",""fp"":""122026""}")
+                Click(f.Button1)
+                Assert.Equal(0, f.grd.Rows.Count)
                 f.Close()
             End Sub)
     End Sub
