@@ -225,6 +225,8 @@ Public Class acc_journal
         ' Rebuilding the controls and rerunning Load clears every field, so id is empty and the
         ' next save inserts. It also reloads the ledger lists and the day's grid. The WithEvents
         ' fields are reassigned, so the Handles clauses attach to the new controls.
+        ' The old controls are disposed, not only removed, so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Me.Controls.Clear()
         Call InitializeComponent()
         Call acc_journal_Load(e, e)

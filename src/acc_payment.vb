@@ -259,6 +259,8 @@ Public Class acc_payment
         ' Rebuilding the controls empties every field, including id, so the next save creates a
         ' new voucher; the WithEvents fields are reassigned, so the Handles clauses attach to the
         ' new controls.
+        ' The old controls are disposed, not only removed, so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Me.Controls.Clear()
         InitializeComponent()
         ' Load sets dt.Value again, and a changed value raises dt_ValueChanged, which reloads the

@@ -187,6 +187,8 @@ Public Class acc_receipt
         md.strwrds(details.Text, 2)
         ' The form is reset by rebuilding its controls, which clears id so the next save takes the
         ' new-voucher path. Assigning the WithEvents fields again re-attaches the Handles clauses.
+        ' The old controls are disposed, not only removed, so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Me.Controls.Clear()
         Me.InitializeComponent()
         acc_receipt_Load(e, e)

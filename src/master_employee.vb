@@ -131,6 +131,8 @@ Public Class master_employee
 
         ' Rebuilding the controls clears every field, including id, so the next save inserts a new
         ' record. Load is called by hand because the Load event does not fire again.
+        ' The old controls are disposed, not only removed, so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Me.Controls.Clear()
         InitializeComponent()
         master_employee_Load(e, e)

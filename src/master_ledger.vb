@@ -30,6 +30,8 @@ Public Class master_ledger
 
         ' Rebuilding the controls clears the fields and refills both grids. Load ends on TabPage2,
         ' so the tab is chosen again afterwards.
+        ' The old controls are disposed, not only removed, so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Controls.Clear()
         InitializeComponent()
         acc_grp_ledger_Load(e, e)
@@ -150,6 +152,8 @@ Public Class master_ledger
             EXEC()
         End If
 
+        ' The old controls are disposed, not only removed, so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Controls.Clear()
         InitializeComponent()
         acc_grp_ledger_Load(e, e)

@@ -150,6 +150,8 @@ Public Class master_party
 
         ' Recreating the controls clears every field and rebinds the grid and groups. Reassigning
         ' the WithEvents fields re-hooks the handlers.
+        ' The old controls are disposed, not only removed, so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Me.Controls.Clear()
         InitializeComponent()
         master_party_Load(e, e)

@@ -59,6 +59,8 @@ Public Class master_products
         strwrds(wt.Text, 4)
         ' Rebuilding every control empties all fields and the grid; Load does not fire again, so
         ' it is called by hand to refill the list.
+        ' The old controls are disposed, not only removed, so their handles are freed.
+        For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Me.Controls.Clear()
         InitializeComponent()
         master_products_Load(e, e)
