@@ -20,10 +20,14 @@ Module md
     Public uid, role As Integer
     Public autocorrect As Boolean = True
     Public comp As String = "", ccgstin As String = ""
+    ''' <summary>
+    ''' The logon to Lannetro.mdb, from App.config; COPEN and the reports use it.
+    ''' </summary>
+    Public dbuser As String = ConfigurationManager.AppSettings("dbuser"), dbpassword As String = ConfigurationManager.AppSettings("dbpassword")
     Public a_sale As Integer = 2, a_purchase As Integer = 3, a_cgst As Integer = 4, a_sgst As Integer = 5, a_igst As Integer = 6, a_sl As Integer = 7, a_oc As Integer = 8
     Public Sub COPEN()
         cn = New OleDb.OleDbConnection
-        cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Lannetro.mdb;Persist Security Info=True;Jet OLEDB:Database Password=" & ConfigurationManager.AppSettings("dbpassword")
+        cn.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\Lannetro.mdb;Persist Security Info=True;Jet OLEDB:Database Password=" & dbpassword
         cn.Open()
     End Sub
     Public Sub CCLOSE()

@@ -9,7 +9,7 @@ Public Class rpt_GSTR1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim rp As New GSTR1
         rp.DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-        rp.DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
+        rp.DataSourceConnections.Item(0).SetLogon(dbuser, dbpassword)
         ' Both year and month are matched, so the same month of another year is excluded.
         rp.RecordSelectionFormula = "year({sales.dt})= " & dt.Value.Year & " and month({sales.dt})= " & dt.Value.Month
         rp.Refresh()

@@ -15,9 +15,9 @@ Public Class rpt_PAL
         End If
         Dim cat As New PAL
         cat.Subreports("cr").DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-        cat.Subreports("cr").DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
+        cat.Subreports("cr").DataSourceConnections.Item(0).SetLogon(dbuser, dbpassword)
         cat.Subreports("dr").DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-        cat.Subreports("dr").DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
+        cat.Subreports("dr").DataSourceConnections.Item(0).SetLogon(dbuser, dbpassword)
         ' Debit side takes group types 3 and 5, credit side 2 and 4; the cut-off runs to 23:59:59
         ' so the whole chosen day counts, matching the SQL totals below.
         cat.Subreports("dr").RecordSelectionFormula = "{trans.dt}<= CDateTime (" & tto.Value.Year & ", " & tto.Value.Month & ", " & tto.Value.Day & ", 23, 59, 59) and ({Grp.typ}=3 or {Grp.typ}=5)"

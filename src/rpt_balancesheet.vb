@@ -15,9 +15,9 @@ Public Class rpt_balancesheet
         End If
         Dim rpt As New balancesheet
         rpt.Subreports("cr").DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-        rpt.Subreports("cr").DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
+        rpt.Subreports("cr").DataSourceConnections.Item(0).SetLogon(dbuser, dbpassword)
         rpt.Subreports("dr").DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-        rpt.Subreports("dr").DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
+        rpt.Subreports("dr").DataSourceConnections.Item(0).SetLogon(dbuser, dbpassword)
         ' Ending at 23:59:59 keeps transactions timed later on the chosen day. The dr subreport
         ' lists group type 0, cr type 1.
         rpt.Subreports("dr").RecordSelectionFormula = "{trans.dt}<= CDateTime (" & Me.tto.Value.Year & ", " & Me.tto.Value.Month & ", " & Me.tto.Value.Day & ", 23, 59, 59) and {Grp.typ}=0"

@@ -21,7 +21,7 @@ Public Class rpt_invoice
         End If
         Dim inv As New Invoice
         inv.DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-        inv.DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
+        inv.DataSourceConnections.Item(0).SetLogon(dbuser, dbpassword)
         ' One number selects just that invoice; both give an inclusive range, e.g. 5 and 9 select
         ' ids 5 to 9.
         If Val(frm.Text) > 0 And Val(tto.Text) <= 0 Then

@@ -128,7 +128,7 @@ Public Class rpt_ledger
         With rep
 
             .DataSourceConnections.Item(0).SetConnection("", Application.UserAppDataPath & "\Lannetro.mdb", True)
-            .DataSourceConnections.Item(0).SetLogon(ConfigurationManager.AppSettings("dbuser"), ConfigurationManager.AppSettings("dbpassword"))
+            .DataSourceConnections.Item(0).SetLogon(dbuser, dbpassword)
             ' Covers whole days, from midnight of the start date to 23:59:59 of the end date.
             .RecordSelectionFormula = "{ledger1.id}=" & Val(ledger.Text) & " and {trans1.dt}<= CDateTime (" & tto.Value.Year & ", " & tto.Value.Month & ", " & tto.Value.Day & ", 23, 59, 59) and {trans1.dt}>= CDateTime (" & frm.Value.Year & ", " & frm.Value.Month & ", " & frm.Value.Day & ", 00, 00, 00)"
 
