@@ -271,7 +271,7 @@ Public Class acc_journal
     ''' <summary>
     ''' Stretches the help panel to the window's right edge, less a 30 px margin.
     ''' </summary>
-    Private Sub acc_jornal_Resize(sender As Object, e As System.EventArgs) Handles MyBase.Resize
+    Private Sub acc_journal_Resize(sender As Object, e As System.EventArgs) Handles MyBase.Resize
         hlp.Width = Me.Width - hlp.Left - 30
     End Sub
 
@@ -419,7 +419,7 @@ How this transaction is registered\par
 
     End Sub
 
-    Private Sub Label12_Click(sender As Object, e As System.EventArgs) Handles af.Click
+    Private Sub af_Click(sender As Object, e As System.EventArgs) Handles af.Click
 
     End Sub
 

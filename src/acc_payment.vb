@@ -308,7 +308,7 @@ Public Class acc_payment
 
     End Sub
 
-    Private Sub acc_jornal_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
+    Private Sub acc_payment_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         ' The help panel reaches 30 pixels short of the form's right edge; with a width of 1386
         ' and left of 787 it is 569 wide.
         hlp.Width = Me.Width - hlp.Left - 30
@@ -426,7 +426,7 @@ Public Class acc_payment
 
     End Sub
 
-    Private Sub Label12_Click(sender As Object, e As EventArgs) Handles af.Click
+    Private Sub af_Click(sender As Object, e As EventArgs) Handles af.Click
 
     End Sub
 

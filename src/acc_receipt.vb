@@ -230,7 +230,7 @@ Public Class acc_receipt
         transid = 0
     End Sub
 
-    Private Sub acc_jornal_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub acc_receipt_Resize(sender As Object, e As EventArgs) Handles Me.Resize
 
     End Sub
 
@@ -331,7 +331,7 @@ Public Class acc_receipt
 
     End Sub
 
-    Private Sub Label12_Click(sender As Object, e As EventArgs) Handles af.Click
+    Private Sub af_Click(sender As Object, e As EventArgs) Handles af.Click
 
     End Sub
 

@@ -363,7 +363,7 @@ Public Class frm_template
     End Sub
 
 
-    Private Sub CheckBox7_CheckedChanged(sender As Object, e As EventArgs) Handles shw.CheckedChanged
+    Private Sub shw_CheckedChanged(sender As Object, e As EventArgs) Handles shw.CheckedChanged
         If shw.Checked Then
             pass.PasswordChar = Chr(0)
         Else
@@ -414,11 +414,11 @@ Public Class frm_template
         TabControl1.SelectedTab = TabPage4
     End Sub
 
-    Private Sub RichTextBox1_TextChanged(sender As Object, e As EventArgs) Handles terms.TextChanged
+    Private Sub terms_TextChanged(sender As Object, e As EventArgs) Handles terms.TextChanged
 
     End Sub
 
-    Private Sub RichTextBox1_SelectionChanged(sender As Object, e As EventArgs) Handles terms.SelectionChanged
+    Private Sub terms_SelectionChanged(sender As Object, e As EventArgs) Handles terms.SelectionChanged
         terms.SelectionLength = 0
     End Sub
 

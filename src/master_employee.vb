@@ -208,7 +208,7 @@ Public Class master_employee
         End If
     End Sub
 
-    Private Sub MaskedTextBox1_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles emergency.MaskInputRejected
+    Private Sub emergency_MaskInputRejected(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MaskInputRejectedEventArgs) Handles emergency.MaskInputRejected
 
     End Sub
 

@@ -34,7 +34,7 @@ Public Class master_ledger
         For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Controls.Clear()
         InitializeComponent()
-        acc_grp_ledger_Load(e, e)
+        master_ledger_Load(e, e)
 
         TabControl1.SelectedTab = TabPage1
 
@@ -42,7 +42,7 @@ Public Class master_ledger
 
     End Sub
 
-    Private Sub acc_grp_ledger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub master_ledger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         gthlp()
         Dim dt As DataTable
         sql = "Select id,grp,typ,ord from grp"
@@ -156,7 +156,7 @@ Public Class master_ledger
         For Each c As Control In Controls.Cast(Of Control).ToArray : c.Dispose() : Next
         Controls.Clear()
         InitializeComponent()
-        acc_grp_ledger_Load(e, e)
+        master_ledger_Load(e, e)
 
 
         TabControl1.SelectedTab = TabPage2
@@ -165,7 +165,7 @@ Public Class master_ledger
 
     End Sub
 
-    Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles lgrd.CellDoubleClick
+    Private Sub lgrd_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles lgrd.CellDoubleClick
         If Val(lgrd.Rows(lgrd.CurrentRow.Index).Cells(0).Value) = 0 Then Exit Sub
         lid.Text = Val(lgrd.Rows(lgrd.CurrentRow.Index).Cells(0).Value)
         ledger.Text = lgrd.Rows(lgrd.CurrentRow.Index).Cells(1).Value

@@ -1,10 +1,10 @@
 Public Class rpt_invoice
     Dim srch As New List(Of String)
-    Private Sub rpt_ledger_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub rpt_invoice_Load(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
 
-    Private Sub rpt_ledger_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub rpt_invoice_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         crv.Left = 5
         ' Keeps the viewer filling the form below the input row.
         crv.Height = Me.Height - crv.Top - 20

@@ -73,7 +73,7 @@ Public Class rpt_ledger
 
     End Sub
 
-    Private Sub ledger_settings_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ledger.Leave
+    Private Sub ledger_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles ledger.Leave
         On Error Resume Next
         If (ActiveControl.Name <> lst.Name) Then
 
