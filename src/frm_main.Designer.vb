@@ -34,20 +34,20 @@ Partial Class frm_main
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_main))
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.TransactionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SqlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CashSalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OutwardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SQLToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchaseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalaryAndAdvancesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EditSalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AccountsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RecieptsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PaymentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.JournalVoucherToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReportsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AccountsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.LedgerReportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrintToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InvoiceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EWayBillToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ProductSalesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -101,7 +101,7 @@ Partial Class frm_main
         'MenuStrip1
         '
         Me.MenuStrip1.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TransactionToolStripMenuItem, Me.ToolStripMenuItem1, Me.ReportsToolStripMenuItem, Me.MasterToolStripMenuItem, Me.GSTToolStripMenuItem, Me.AccountToolStripMenuItem, Me.WindowsToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TransactionToolStripMenuItem, Me.AccountsToolStripMenuItem, Me.ReportsToolStripMenuItem, Me.MasterToolStripMenuItem, Me.GSTToolStripMenuItem, Me.AccountToolStripMenuItem, Me.WindowsToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.MdiWindowListItem = Me.WindowsToolStripMenuItem
         Me.MenuStrip1.Name = "MenuStrip1"
@@ -113,17 +113,17 @@ Partial Class frm_main
         '
         'TransactionToolStripMenuItem
         '
-        Me.TransactionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SqlToolStripMenuItem, Me.CashSalesToolStripMenuItem, Me.OutwardToolStripMenuItem, Me.SQLToolStripMenuItem1, Me.EditSalesToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.TransactionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SalesToolStripMenuItem, Me.CashSalesToolStripMenuItem, Me.PurchaseToolStripMenuItem, Me.SalaryAndAdvancesToolStripMenuItem, Me.EditSalesToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.TransactionToolStripMenuItem.Name = "TransactionToolStripMenuItem"
         Me.TransactionToolStripMenuItem.Size = New System.Drawing.Size(92, 20)
         Me.TransactionToolStripMenuItem.Text = "&Transaction"
         '
-        'SqlToolStripMenuItem
+        'SalesToolStripMenuItem
         '
-        Me.SqlToolStripMenuItem.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SqlToolStripMenuItem.Name = "SqlToolStripMenuItem"
-        Me.SqlToolStripMenuItem.Size = New System.Drawing.Size(224, 22)
-        Me.SqlToolStripMenuItem.Text = "&Sales"
+        Me.SalesToolStripMenuItem.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SalesToolStripMenuItem.Name = "SalesToolStripMenuItem"
+        Me.SalesToolStripMenuItem.Size = New System.Drawing.Size(224, 22)
+        Me.SalesToolStripMenuItem.Text = "&Sales"
         '
         'CashSalesToolStripMenuItem
         '
@@ -131,17 +131,17 @@ Partial Class frm_main
         Me.CashSalesToolStripMenuItem.Size = New System.Drawing.Size(224, 22)
         Me.CashSalesToolStripMenuItem.Text = "&Cash Sales"
         '
-        'OutwardToolStripMenuItem
+        'PurchaseToolStripMenuItem
         '
-        Me.OutwardToolStripMenuItem.Name = "OutwardToolStripMenuItem"
-        Me.OutwardToolStripMenuItem.Size = New System.Drawing.Size(224, 22)
-        Me.OutwardToolStripMenuItem.Text = "&Purchase"
+        Me.PurchaseToolStripMenuItem.Name = "PurchaseToolStripMenuItem"
+        Me.PurchaseToolStripMenuItem.Size = New System.Drawing.Size(224, 22)
+        Me.PurchaseToolStripMenuItem.Text = "&Purchase"
         '
-        'SQLToolStripMenuItem1
+        'SalaryAndAdvancesToolStripMenuItem
         '
-        Me.SQLToolStripMenuItem1.Name = "SQLToolStripMenuItem1"
-        Me.SQLToolStripMenuItem1.Size = New System.Drawing.Size(224, 22)
-        Me.SQLToolStripMenuItem1.Text = "&Salary And Advances"
+        Me.SalaryAndAdvancesToolStripMenuItem.Name = "SalaryAndAdvancesToolStripMenuItem"
+        Me.SalaryAndAdvancesToolStripMenuItem.Size = New System.Drawing.Size(224, 22)
+        Me.SalaryAndAdvancesToolStripMenuItem.Text = "&Salary And Advances"
         '
         'EditSalesToolStripMenuItem
         '
@@ -155,12 +155,12 @@ Partial Class frm_main
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(224, 22)
         Me.ExitToolStripMenuItem.Text = "E&xit"
         '
-        'ToolStripMenuItem1
+        'AccountsToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RecieptsToolStripMenuItem, Me.PaymentsToolStripMenuItem, Me.JournalVoucherToolStripMenuItem})
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(75, 20)
-        Me.ToolStripMenuItem1.Text = "&Accounts"
+        Me.AccountsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RecieptsToolStripMenuItem, Me.PaymentsToolStripMenuItem, Me.JournalVoucherToolStripMenuItem})
+        Me.AccountsToolStripMenuItem.Name = "AccountsToolStripMenuItem"
+        Me.AccountsToolStripMenuItem.Size = New System.Drawing.Size(75, 20)
+        Me.AccountsToolStripMenuItem.Text = "&Accounts"
         '
         'RecieptsToolStripMenuItem
         '
@@ -182,7 +182,7 @@ Partial Class frm_main
         '
         'ReportsToolStripMenuItem
         '
-        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AccountsToolStripMenuItem1, Me.SalesToolStripMenuItem, Me.ProductSalesToolStripMenuItem, Me.ClosingBalanceToolStripMenuItem, Me.ProfitAndLossAccoountToolStripMenuItem, Me.BalanceSheetToolStripMenuItem})
+        Me.ReportsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AccountsToolStripMenuItem1, Me.PrintToolStripMenuItem, Me.ProductSalesToolStripMenuItem, Me.ClosingBalanceToolStripMenuItem, Me.ProfitAndLossAccoountToolStripMenuItem, Me.BalanceSheetToolStripMenuItem})
         Me.ReportsToolStripMenuItem.Name = "ReportsToolStripMenuItem"
         Me.ReportsToolStripMenuItem.Size = New System.Drawing.Size(68, 20)
         Me.ReportsToolStripMenuItem.Text = "&Reports"
@@ -200,12 +200,12 @@ Partial Class frm_main
         Me.LedgerReportToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.LedgerReportToolStripMenuItem.Text = "&Ledger Report"
         '
-        'SalesToolStripMenuItem
+        'PrintToolStripMenuItem
         '
-        Me.SalesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InvoiceToolStripMenuItem, Me.EWayBillToolStripMenuItem})
-        Me.SalesToolStripMenuItem.Name = "SalesToolStripMenuItem"
-        Me.SalesToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
-        Me.SalesToolStripMenuItem.Text = "&Print"
+        Me.PrintToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InvoiceToolStripMenuItem, Me.EWayBillToolStripMenuItem})
+        Me.PrintToolStripMenuItem.Name = "PrintToolStripMenuItem"
+        Me.PrintToolStripMenuItem.Size = New System.Drawing.Size(229, 22)
+        Me.PrintToolStripMenuItem.Text = "&Print"
         '
         'InvoiceToolStripMenuItem
         '
@@ -579,19 +579,19 @@ Partial Class frm_main
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents TransactionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SqlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CashSalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OutwardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SQLToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalaryAndAdvancesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EditSalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AccountsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RecieptsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PaymentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents JournalVoucherToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReportsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AccountsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LedgerReportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InvoiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EWayBillToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ProductSalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

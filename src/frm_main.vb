@@ -67,7 +67,7 @@ Public Class frm_main
         End If
     End Sub
 
-    Private Sub SqlToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SqlToolStripMenuItem.Click
+    Private Sub SalesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalesToolStripMenuItem.Click
         trans_sales.MdiParent = Me
         trans_sales.Show()
         trans_sales.BringToFront()
@@ -81,14 +81,14 @@ Public Class frm_main
         sp.Visible = False
     End Sub
 
-    Private Sub OutwardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OutwardToolStripMenuItem.Click
+    Private Sub PurchaseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurchaseToolStripMenuItem.Click
         trans_purchase.MdiParent = Me
         trans_purchase.Show()
         trans_purchase.BringToFront()
         sp.Visible = False
     End Sub
 
-    Private Sub SQLToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SQLToolStripMenuItem1.Click
+    Private Sub SalaryAndAdvancesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalaryAndAdvancesToolStripMenuItem.Click
         trans_employee.MdiParent = Me
         trans_employee.Show()
         trans_employee.BringToFront()

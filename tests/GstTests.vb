@@ -47,7 +47,7 @@ Public Class GstTests
     Sub Gstr2aMatchesPurchasesAndPrefillsTheMissingOne()
         Run(Sub()
                 Dim p = NewParty("Gst Supplier", "32GSTSU1234G1Z5")
-                Menu(Forms.frm_main.OutwardToolStripMenuItem)
+                Menu(Forms.frm_main.PurchaseToolStripMenuItem)
                 Forms.trans_purchase.party.Text = p
                 Forms.trans_purchase.dt.Value = New Date(2026, 11, 20)
                 Forms.trans_purchase.tamt.Text = "1000"
@@ -89,7 +89,7 @@ Public Class GstTests
     Sub Gstr2ReportListsPurchasesOfTheRange()
         Run(Sub()
                 Dim p = NewParty("Range Supplier", "32RANGE1234R1Z5")
-                Menu(Forms.frm_main.OutwardToolStripMenuItem)
+                Menu(Forms.frm_main.PurchaseToolStripMenuItem)
                 Forms.trans_purchase.party.Text = p
                 Forms.trans_purchase.dt.Value = New Date(2019, 5, 10)
                 Forms.trans_purchase.tamt.Text = "400"

@@ -16,7 +16,7 @@ Public Class RefusalTests
                 Assert.Equal({"Enter the Ledger!"}, Empty(m.LedgerGroupToolStripMenuItem, Forms.master_ledger, "Button2"))
                 Assert.Equal({"Enter the Product!"}, Empty(m.ProductsToolStripMenuItem, Forms.master_products, "Button2"))
                 Assert.Equal({"Enter the Employee Name!"}, Empty(m.EmployeeToolStripMenuItem, Forms.master_employee, "Save"))
-                Assert.Equal({"Select the Employee!"}, Empty(m.SQLToolStripMenuItem1, Forms.trans_employee, "Button3"))
+                Assert.Equal({"Select the Employee!"}, Empty(m.SalaryAndAdvancesToolStripMenuItem, Forms.trans_employee, "Button3"))
                 Assert.Equal({"Enter the Amount!"}, Empty(m.PaymentsToolStripMenuItem, Forms.acc_payment, "save"))
                 Assert.Equal({"Enter the Amount!"}, Empty(m.JournalVoucherToolStripMenuItem, Forms.acc_journal, "save"))
                 Assert.Equal({"Select the Products!"}, Empty(m.CashSalesToolStripMenuItem, Forms.trans_Sales_Cash, "Button4"))

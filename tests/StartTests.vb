@@ -94,7 +94,7 @@ Public Class StartTests
                 Dim b = Sell(NewParty("Chart Party", "32CHART1234C1Z5"), {(NewProduct("Lamp", 500, 18), 1.0)})
                 Forms.rpt_invoice.Close()
                 Forms.trans_sales.Close()
-                Menu(Forms.frm_main.OutwardToolStripMenuItem)
+                Menu(Forms.frm_main.PurchaseToolStripMenuItem)
                 Forms.trans_purchase.party.Text = NewParty("Chart Supplier", "32CHARS1234C1Z5")
                 Forms.trans_purchase.tamt.Text = "300"
                 Click(Forms.trans_purchase.Button4)
@@ -110,7 +110,7 @@ Public Class StartTests
                 File.WriteAllText(Application.LocalUserAppDataPath & "/backup.ttf", Format(Today.AddDays(-30), "dd-MMM-yyyy"))
                 For Each shown In {True, False}
                     m.chk(4) = shown
-                    Menu(m.OutwardToolStripMenuItem)
+                    Menu(m.PurchaseToolStripMenuItem)
                     Forms.trans_purchase.Close()
                     Assert.Equal(If(shown, 1, 0), backups())
                 Next

@@ -74,7 +74,7 @@ Public Class TransTests
         Run(Sub()
                 Dim p = NewParty("Cheap Party", "32CHEAP1234C1Z5")
                 Dim g = NewProduct("Glass", 100, 18)
-                Menu(Forms.frm_main.SqlToolStripMenuItem)
+                Menu(Forms.frm_main.SalesToolStripMenuItem)
                 Dim f = Forms.trans_sales
                 Assert.Equal({"Select the Party!"}, Click(f.Button1))
                 Assert.Equal({"Select the Party!"}, Click(f.Button4))
@@ -119,7 +119,7 @@ Public Class TransTests
     <Fact>
     Sub PurchasePostsTheBillAndItsTax()
         Run(Sub()
-                Menu(Forms.frm_main.OutwardToolStripMenuItem)
+                Menu(Forms.frm_main.PurchaseToolStripMenuItem)
                 Dim f = Forms.trans_purchase
                 Assert.Equal({"Select the Party!"}, Click(f.Button4))
                 f.Close()
@@ -127,7 +127,7 @@ Public Class TransTests
                 Dim s = NewParty("Supplier", "32SUPPL1234S1Z5")
                 sql = "Update party set id=700 where id=?"
                 EXEC(Val(s))
-                Menu(Forms.frm_main.OutwardToolStripMenuItem)
+                Menu(Forms.frm_main.PurchaseToolStripMenuItem)
                 f = Forms.trans_purchase
                 f.party.Text = "no such supplier"
                 Key(f.party, Keys.Down)
@@ -167,7 +167,7 @@ Public Class TransTests
                     .Close()
                 End With
                 Dim emp = Q("Select id from employee where nme='Suma'")
-                Menu(Forms.frm_main.SQLToolStripMenuItem1)
+                Menu(Forms.frm_main.SalaryAndAdvancesToolStripMenuItem)
                 Dim f = Forms.trans_employee
                 f.nme.Text = "no such employee"
                 Key(f.nme, Keys.Down)
@@ -198,7 +198,7 @@ Public Class TransTests
     <Fact>
     Sub DeleteSaleAndPurchaseWithWhatTheyPosted()
         Run(Sub()
-                Menu(Forms.frm_main.OutwardToolStripMenuItem)
+                Menu(Forms.frm_main.PurchaseToolStripMenuItem)
                 Forms.trans_purchase.party.Text = NewParty("Gone Supplier", "32GONES1234G1Z5")
                 Forms.trans_purchase.tamt.Text = "500"
                 Click(Forms.trans_purchase.Button4)

@@ -152,7 +152,7 @@ Friend Module UI
     ' A bill entered on the Sales screen (or Cash Sales with cash); returns its bill number.
     ' before runs when the lines are in, before the save.
     Public Function Sell(party As String, lines As (product As String, qty As Double)(), Optional igst As Boolean = False, Optional cash As Boolean = False, Optional before As Action = Nothing) As Long
-        Menu(If(cash, Forms.frm_main.CashSalesToolStripMenuItem, Forms.frm_main.SqlToolStripMenuItem))
+        Menu(If(cash, Forms.frm_main.CashSalesToolStripMenuItem, Forms.frm_main.SalesToolStripMenuItem))
         Dim f As Form = If(cash, CType(Forms.trans_Sales_Cash, Form), Forms.trans_sales)
         Dim c = Function(n As String) f.Controls.Find(n, True)(0)
         c("party").Text = party
