@@ -211,9 +211,9 @@ Module md
             ' stream opens.
             Dim fileBuffer() As Byte = File.ReadAllBytes(filetoupload)
             ftprequest.ContentLength = fileBuffer.Length
-            Using requeststrem As Stream = ftprequest.GetRequestStream()
-                requeststrem.Write(fileBuffer, 0, fileBuffer.Length)
-                requeststrem.Close()
+            Using requeststream As Stream = ftprequest.GetRequestStream()
+                requeststream.Write(fileBuffer, 0, fileBuffer.Length)
+                requeststream.Close()
             End Using
         Catch ex As Exception
             ' The caller learns of a failed upload.
@@ -225,7 +225,7 @@ Module md
     ''' Reads a GST return JSON file and writes its B2B section to the console. That covers each
     ''' ctin entry, its invoices and each invoice's items.
     ''' </summary>
-    Public Sub gtJason(ByVal js As String)
+    Public Sub gtJson(ByVal js As String)
         Dim str As String = File.ReadAllText(js)
         Dim wk As JObject = JObject.Parse(str)
         Dim gstin As String
@@ -271,7 +271,7 @@ Module md
         Next
 
     End Sub
-    Public Sub stJason(ByVal js As String, ByVal fdt As Date, ByVal tdt As Date)
+    Public Sub stJson(ByVal js As String, ByVal fdt As Date, ByVal tdt As Date)
         sql = "Select sales.id,sales.dt,sales.amt,sales.gst,sales.igst,party.gsttin,party.party from sales left join party on sales.party=party.id where sales.dt<=#" & Format(tdt, "dd-MMM-yyyy") & "# and sales.dt>=#" & Format(fdt, "dd-MMM-yyyy") & "# order by party.id"
         r()
         sql = "Select gsttin from company"

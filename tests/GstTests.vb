@@ -64,7 +64,7 @@ Public Class GstTests
                 Dim f = Forms.frm_gstr2a
                 FileAnswer = js
                 Click(f.Button1)
-                stJason(js, Today, Today)
+                stJson(js, Today, Today)
                 Assert.Equal("Purchase Found", f.grd.Rows(0).Cells("status").Value)
                 Assert.Null(f.grd.Rows(1).Cells("status").Value)
                 DoubleClick(f.grd, 1, 0)
