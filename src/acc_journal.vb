@@ -12,7 +12,6 @@ Public Class acc_journal
         grd.AlternatingRowsDefaultCellStyle.BackColor = Color.Beige
 
 
-        sql = "Select voucher.id as ID,voucher.transid as trans,voucher."
 
         ' Changing the date runs dt_ValueChanged, which fills the grid with that day's vouchers.
         dt.Value = Now()
@@ -83,7 +82,7 @@ Public Class acc_journal
 
     End Sub
     Private Sub blst_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles blst.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             If blst.SelectedIndex < 0 Then Exit Sub
             bledger.Text = blst.SelectedItem.ToString
             blst.Visible = False
@@ -145,7 +144,7 @@ Public Class acc_journal
     End Sub
 
     Private Sub tlst_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles tlst.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             If tlst.SelectedIndex < 0 Then Exit Sub
             tledger.Text = tlst.SelectedItem.ToString
             tlst.Visible = False

@@ -8,7 +8,6 @@ Public Class acc_payment
         gthlp()
         grd.RowsDefaultCellStyle.BackColor = Color.Bisque
         grd.AlternatingRowsDefaultCellStyle.BackColor = Color.Beige
-        sql = "Select voucher.id as ID,voucher.transid as trans,voucher."
         dt.Value = Now()
         srch.Clear()
         srch1.Clear()
@@ -97,7 +96,7 @@ Public Class acc_payment
     End Sub
 
     Private Sub blst_KeyPress(sender As Object, e As KeyPressEventArgs) Handles blst.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             If blst.SelectedIndex < 0 Then
                 Exit Sub
             End If
@@ -172,7 +171,7 @@ Public Class acc_payment
     End Sub
 
     Private Sub tlst_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tlst.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             If tlst.SelectedIndex < 0 Then
                 Exit Sub
             End If

@@ -6,7 +6,6 @@ Public Class acc_receipt
         gthlp()
         grd.RowsDefaultCellStyle.BackColor = Color.Bisque
         grd.AlternatingRowsDefaultCellStyle.BackColor = Color.Beige
-        md.sql = "Select voucher.id as ID,voucher.transid as trans,voucher."
         ' The grid is filled only in dt_ValueChanged, so the day's receipts are listed through
         ' this assignment.
         dt.Value = Now

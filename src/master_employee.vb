@@ -165,7 +165,7 @@ Public Class master_employee
         ' The group is chosen by its display text, so two groups with the same name cannot be told
         ' apart here.
         grp.Text = grd.Rows(grd.CurrentRow.Index).Cells("gg").Value
-        blood.SelectedIndex = CInt(Val(grd.Rows(grd.CurrentRow.Index).Cells("blood").Value))
+        blood.SelectedIndex = Val(grd.Rows(grd.CurrentRow.Index).Cells("blood").Value)
         emergency.Text = grd.Rows(grd.CurrentRow.Index).Cells("emergency").Value
 
         If (My.Computer.FileSystem.FileExists(Application.UserAppDataPath & "\img-" & Val(id.Text) & ".jpg")) Then

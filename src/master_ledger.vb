@@ -49,7 +49,7 @@ Public Class master_ledger
         r()
         While rs.Read
             lgrp.Items.Add(rs(1))
-            lgid(lgrp.Items.Count - 1) = CInt(rs(0))
+            lgid(lgrp.Items.Count - 1) = rs(0)
             Dim n As Integer = ggrd.Rows.Add
             ' Cell i takes field i, so the select's column order must match the ID, Group, type,
             ' Order grid columns.

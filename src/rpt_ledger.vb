@@ -9,7 +9,6 @@ Public Class rpt_ledger
         srch.Clear()
         sql = "Select id,ledger from ledger"
         r()
-        Dim tr As Boolean = False
         While rs.Read
 
             srch.Add(rs(0) & " - " & rs(1))
@@ -152,7 +151,6 @@ Public Class rpt_ledger
         srch.Clear()
         sql = "Select id,ledger from ledger"
         r()
-        Dim tr As Boolean = False
         While rs.Read
 
             srch.Add(rs(0) & " - " & rs(1))

@@ -135,11 +135,9 @@ Public Class trans_purchase
             End If
         End If
         If (e.KeyCode = Keys.Enter) Then
-            Dim a As String
             If plst.SelectedIndex < 0 Then
                 Exit Sub
             End If
-            a = plst.SelectedItem.ToString()
             party.Text = plst.SelectedItem.ToString()
             plst.Visible = False
         End If
@@ -162,7 +160,7 @@ Public Class trans_purchase
     End Sub
 
     Private Sub plst_KeyPress(sender As Object, e As KeyPressEventArgs) Handles plst.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = Chr(Keys.Enter) Then
             If plst.SelectedIndex < 0 Then
                 Exit Sub
             End If

@@ -128,7 +128,6 @@ Public Class trans_sales
         End If
         If e.KeyCode = Keys.Enter Then
             If plst.SelectedIndex < 0 Then Exit Sub
-            Dim str = plst.SelectedItem.ToString
             party.Text = plst.SelectedItem.ToString
             plst.Visible = False
             process()
