@@ -27,10 +27,10 @@ Public Class frm_gstr1_export
         sql = "SELECT Party.gsttin,Party.party,Sales.dt,Sales.id,sum(stock_trans.price*stock_trans.outward),stock_trans.sgst,stock_trans.cgst,stock_trans.igst,Sales.amt  FROM   ((sales inner JOIN Party ON Party.id=Sales.party) left join stock_trans on stock_trans.bno=sales.id) where year(sales.dt)=" & dt.Value.Year & " and month(sales.dt)=" & dt.Value.Month & " Group by  Party.gsttin,Party.party,Sales.dt,Sales.id,stock_trans.sgst,stock_trans.cgst,stock_trans.igst,sales.amt"
         r()
         grd1.Rows.Clear()
-        Dim za As String = ""
-        Dim zb As Integer = 0
-        Dim zc As Boolean = False
-        Dim zd As Boolean = False
+        Dim prevgstin As String = ""
+        Dim previnv As Integer = 0
+        Dim invopen As Boolean = False
+        Dim ctinopen As Boolean = False
         Dim writer As System.IO.StreamWriter
         ' The file is overwritten on each Process, and Export only copies it, so it holds the last
         ' month processed.
@@ -42,26 +42,26 @@ Public Class frm_gstr1_export
             If c = 0 Then writer.WriteLine("{" & Chr(34) & "gstin" & Chr(34) & ":" & Chr(34) & ccgstin & Chr(34) & "," & Chr(34) & "fp" & Chr(34) & ":" & Chr(34) & Format(dt.Value, "MMyyyy") & Chr(34) & "," & Chr(34) & "version" & Chr(34) & ":" & Chr(34) & "GST2.3.0" & Chr(34) & "," & Chr(34) & "hash" & Chr(34) & ":" & Chr(34) & "hash" & Chr(34) & "," & Chr(34) & "b2b" & Chr(34) & ":" & "[")
             ' A new ctin block opens whenever the GSTIN differs from the previous row, so each
             ' party's rows must come together.
-            If za <> rs(0) Then
-                If zd = True Then writer.WriteLine("]}]},") : zc = False
+            If prevgstin <> rs(0) Then
+                If ctinopen = True Then writer.WriteLine("]}]},") : invopen = False
                 'beginning of party
                 writer.WriteLine("{" & Chr(34) & "ctin" & Chr(34) & ":" & Chr(34) & rs(0) & "" & Chr(34) & "," & Chr(34) & "inv" & Chr(34) & ":[")
-                zd = True
+                ctinopen = True
             End If
-            za = rs(0)
-            If zb <> rs(3) Then
-                If zc = True Then writer.WriteLine("]},")
+            prevgstin = rs(0)
+            If previnv <> rs(3) Then
+                If invopen = True Then writer.WriteLine("]},")
                 ' The GSTIN's first two digits are the state code, so a GSTIN starting 07 gives pos 07.
                 writer.WriteLine("{" & Chr(34) & "inum" & Chr(34) & ":" & Chr(34) & rs(3) & "" & Chr(34) & "," & Chr(34) & "idt" & Chr(34) & ":" & Chr(34) & "" & Format(rs(2), "dd-MM-yyyy") & "" & Chr(34) & "," & Chr(34) & "val" & Chr(34) & ":" & rs(8) & "," & Chr(34) & "pos" & Chr(34) & ":" & Chr(34) & "" & Mid(rs(0), 1, 2) & "" & Chr(34) & "," & Chr(34) & "rchrg" & Chr(34) & ":" & Chr(34) & "N" & Chr(34) & "," & Chr(34) & "inv_typ" & Chr(34) & ":" & Chr(34) & "R" & Chr(34) & "," & Chr(34) & "itms" & Chr(34) & ":" & "[")
                 ' Val stops at the appended letters, so a blank rate reads as 0. With SGST 9, CGST
                 ' 9 and txval 1000, rt is 18, num is 1801, and camt and samt are 90 each.
                 writer.WriteLine("{" & Chr(34) & "num" & Chr(34) & ":" & (Val(rs(5) & "dsg") + Val(rs(6) & "dsg") + Val(rs(7) & "DSG")) & "01" & "," & Chr(34) & "itm_det" & Chr(34) & ":" & "{" & Chr(34) & "txval" & Chr(34) & ":" & rs(4) & "," & Chr(34) & "rt" & Chr(34) & ":" & (Val(rs(5) & "dsg") + Val(rs(6) & "dsg") + Val(rs(7) & "DSG")) & "," & Chr(34) & "camt" & Chr(34) & ":" & Math.Round((Val(rs(6) & "DSG") * rs(4)) / 100, 2) & "," & Chr(34) & "samt" & Chr(34) & ":" & Math.Round((Val(rs(5) & "DSG") * rs(4)) / 100, 2) & "," & Chr(34) & "iamt" & Chr(34) & ":" & Math.Round((Val(rs(7) & "DSG") * rs(4)) / 100, 2) & "," & Chr(34) & "csamt" & Chr(34) & ":" & "0" & "}" & "}")
-                zc = True
+                invopen = True
             Else
                 ' A further rate of the same invoice joins the open itms array after a comma.
                 writer.WriteLine("," & "{" & Chr(34) & "num" & Chr(34) & ":" & (Val(rs(5) & "dsg") + Val(rs(6) & "dsg") + Val(rs(7) & "DSG")) & "01" & "," & Chr(34) & "itm_det" & Chr(34) & ":" & "{" & Chr(34) & "txval" & Chr(34) & ":" & rs(4) & "," & Chr(34) & "rt" & Chr(34) & ":" & (Val(rs(5) & "dsg") + Val(rs(6) & "dsg") + Val(rs(7) & "DSG")) & "," & Chr(34) & "camt" & Chr(34) & ":" & Math.Round((Val(rs(6) & "DSG") * rs(4)) / 100, 2) & "," & Chr(34) & "samt" & Chr(34) & ":" & Math.Round((Val(rs(5) & "DSG") * rs(4)) / 100, 2) & "," & Chr(34) & "iamt" & Chr(34) & ":" & Math.Round((Val(rs(7) & "DSG") * rs(4)) / 100, 2) & "," & Chr(34) & "csamt" & Chr(34) & ":" & "0" & "}" & "}")
             End If
-            zb = rs(3)
+            previnv = rs(3)
             With grd1.Rows(c)
                 .Cells("gstin1").Value = rs(0)
                 .Cells("party1").Value = rs(1)
