@@ -476,14 +476,14 @@ Public Class acc_payment
 
         Dim w1 As String
         Dim w2 As String
-        Dim typ As String
+        Dim cwrd As String
         'Find first word last word whether this word has any sub words
         w1 = ""
-        ' typ becomes the word around the caret and w1 the word before it; for "paid to ele" the
+        ' cwrd becomes the word around the caret and w1 the word before it; for "paid to ele" the
         ' lookup is gtwrds("ele", "to", 1).
         sql = details.Text.Substring(0, details.SelectionStart)
         If sql.LastIndexOf(" ") < 0 Then
-            typ = Trim(sql)
+            cwrd = Trim(sql)
             w1 = ""
             ' With no space and the caret at the end, the whole text is the word and there is no
             ' earlier word.
@@ -492,20 +492,20 @@ Public Class acc_payment
             End If
         Else
             sql = sql.Substring(sql.LastIndexOf(" "))
-            typ = Trim(sql)
+            cwrd = Trim(sql)
         End If
 
         sql = details.Text.Substring(details.SelectionStart)
         sql = StrReverse(sql)
         If sql.LastIndexOf(" ") < 0 Then
-            typ = Trim(typ & StrReverse(sql))
+            cwrd = Trim(cwrd & StrReverse(sql))
             w2 = ""
         Else
             ' Reversing makes the last space the first one after the caret, so this keeps the rest
-            ' of the current word; its trailing space is trimmed at 896.
+            ' of the current word; its trailing space is trimmed in the lookup below.
             sql = sql.Substring(sql.LastIndexOf(" "))
             sql = StrReverse(sql)
-            typ = typ & sql
+            cwrd = cwrd & sql
         End If
         sql = details.Text.Substring(0, details.SelectionStart)
         If sql.LastIndexOf(" ") = -1 Then
@@ -520,7 +520,7 @@ Public Class acc_payment
             End If
         End If
 lbl1:
-        af.Text = gtwrds(Trim(typ), Trim(w1), 1)
+        af.Text = gtwrds(Trim(cwrd), Trim(w1), 1)
     End Sub
 
     Private Sub details_Click(sender As Object, e As EventArgs) Handles details.Click

@@ -70,9 +70,9 @@ Public Class master_products
         Call gthlp()
         sql = "Select id as ID,product as Product,price as Price,gst as GST,acost as Actual_Cost,typ as Typ,hsn as HSN_Code,unit as Unit,descr as Description from products order by product"
         r()
-        Dim theult As New DataTable
-        theult.Load(rs)
-        grd.DataSource = theult
+        Dim dt As New DataTable
+        dt.Load(rs)
+        grd.DataSource = dt
         ' Column 5 is the stored type index, hidden but still read by position on double-click;
         ' column positions follow the SELECT order.
         grd.Columns(5).Visible = False
