@@ -1,6 +1,6 @@
 Public Class master_employee
     Dim ledger As Integer
-    Dim lgid(150) As Integer 'store ledger ID 
+    Dim lgid(150) As Integer 'store ledger group ID
     Dim img As String = ""
 
     Private Function sq(ByVal s As String) As String

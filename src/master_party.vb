@@ -244,8 +244,7 @@ Note : \par Cash Party  is pre-defined in the Party Master, we recommend not to 
     End Sub
 
     Private Sub srch_TextChanged(sender As Object, e As EventArgs) Handles srch.TextChanged
-        Dim l As Integer = grd.Rows.Count - 1
-        For i = 0 To l
+        For i = 0 To grd.Rows.Count - 1
             If InStr(grd.Rows(i).Cells("party").Value.ToString.ToLower, srch.Text.ToLower) Then
                 grd.Rows(i).Selected = True
                 grd.CurrentCell = grd.Rows(i).Cells("party")
