@@ -11,8 +11,6 @@ Public Class acc_journal
         grd.RowsDefaultCellStyle.BackColor = Color.Bisque
         grd.AlternatingRowsDefaultCellStyle.BackColor = Color.Beige
 
-
-
         ' Changing the date runs dt_ValueChanged, which fills the grid with that day's vouchers.
         dt.Value = Now()
         srch.Clear()
